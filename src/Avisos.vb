@@ -1,0 +1,6 @@
+''' <summary>
+''' Notice dialog; OK and Escape both close it, returning DialogResult.Cancel.
+''' </summary>
+Public Class Avisos
+
+End Class
