@@ -43,27 +43,7 @@ Partial Public Class principal
     Dim icoList As List(Of Integer) = New List(Of Integer)()
     Dim nIndex As Object = 0
 
-    Private Declare Auto Function SHGetFileInfo Lib "shell32.dll" (ByVal pszPath As String, ByVal dwFileAttributes As Integer, _
-                                                                   ByRef psfi As SHFILEINFO, ByVal cbsfi As Integer, _
-                                                                   ByVal uFlags As Integer) As IntPtr
-
-    Private Const SHGFI_ICON As Integer = &H100
-    ''' <summary>
-    ''' Zero, so the large icon is what you get whenever SHGFI_SMALLICON is not set.
-    ''' </summary>
-    Private Const SHGFI_LARGEICON As Integer = &H0
-    Private Const SHGFI_SMALLICON As Integer = &H1
     Private Const MAX_PATH As Integer = 260
-
-    Private Structure SHFILEINFO
-
-        Public hIcon As IntPtr
-        Public iIcon As Integer
-        Public dwAttributes As Integer
-        Public szDisplayName As String
-        Public szTypeName As String
-
-    End Structure
 
     Private Sub AddImages(ByVal strFileName As String)
 

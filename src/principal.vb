@@ -62,6 +62,7 @@ Partial Public Class principal
     Dim da As OleDbDataAdapter
 
     Dim dr As DataRow
+    Dim sql As String
 
     Dim emExecucao As Boolean
 
