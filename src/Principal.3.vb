@@ -259,7 +259,7 @@ Partial Public Class principal
         tvCategorias.ExpandAll()
     End Sub
 
-    Private Sub SairToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub SairToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SairToolStripMenuItem1.Click
         Dim escolha As DialogResult
         escolha = MessageBox.Show("Deseja encerrar a aplicação ?", "Encerrar", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
         If escolha = Windows.Forms.DialogResult.Yes Then

@@ -107,9 +107,9 @@ Partial Public Class principal
 
     Public Function getFolder(ByVal str As String)
 
-        ' If there is no backslash, LastIndexOf returns -1 and the whole string is returned. A
+        ' If there is no backslash or slash, LastIndexOfAny returns -1 and the whole string is returned. A
         ' trailing backslash yields an empty name.
-        Dim index As Integer = str.LastIndexOf("\")
+        Dim index As Integer = str.LastIndexOfAny({"\"c, "/"c})
         Dim folderName As String = str.Substring(index + 1)
         Return folderName
 

@@ -298,7 +298,7 @@ Partial Public Class principal
         Me.Cursor = Cursors.Arrow
     End Sub
 
-    Private Sub NovoCodigoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NovoCodigoToolStripMenuItem.Click
+    Private Sub NovoCodigoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NovoCodigoToolStripMenuItem.Click, NovoCodigoToolStripMenuItem1.Click
         NovoCodigo.PerformClick()
     End Sub
 

@@ -239,6 +239,7 @@ Partial Class principal
         Me.SplitContainer1.SplitterWidth = 5
         Me.SplitContainer1.TabIndex = 3
         'tvCategorias
+        Me.tvCategorias.AllowDrop = True
         Me.tvCategorias.Cursor = System.Windows.Forms.Cursors.Hand
         Me.tvCategorias.Dock = System.Windows.Forms.DockStyle.Fill
         Me.tvCategorias.FullRowSelect = True

@@ -249,8 +249,20 @@ Namespace Global.FastColoredTextBoxNS
         End Sub
 
         Public Sub OpenFile(fileName As String)
-            Text = File.ReadAllText(fileName)
+            Text = File.ReadAllText(Arquivo(fileName))
         End Sub
+
+        ''' <summary>The file as Windows finds it: with slashes, and letter case that need not match.</summary>
+        Friend Shared Function Arquivo(nome As String) As String
+            Dim caminho As String = nome.Replace("\", "/")
+            If File.Exists(caminho) OrElse Not caminho.StartsWith("/") Then Return caminho
+            Dim achado As String = "/"
+            For Each parte In caminho.Split({"/"c}, StringSplitOptions.RemoveEmptyEntries)
+                Dim dentro = If(Directory.Exists(achado), Directory.GetFileSystemEntries(achado), New String() {})
+                achado = If(dentro.FirstOrDefault(Function(e) String.Equals(Path.GetFileName(e), parte, StringComparison.OrdinalIgnoreCase)), Path.Combine(achado, parte))
+            Next
+            Return achado
+        End Function
 
         ''' <summary>Shows the colours of the styled ranges; the rest of the text keeps the box's font and colour.</summary>
         Friend Sub Pintar()

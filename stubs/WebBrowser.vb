@@ -44,7 +44,7 @@ Namespace Global.System.Windows.Forms
         End Function
 
         Public Sub Navigate(urlString As String)
-            Dim caminho As String = urlString.Replace("\", "/")
+            Dim caminho As String = Global.FastColoredTextBoxNS.FastColoredTextBox.Arquivo(urlString)
             Select Case Path.GetExtension(caminho).ToLower
                 Case ".png", ".jpg", ".jpeg", ".gif", ".bmp"
                     Documento = "<img src='" & urlString & "'>"

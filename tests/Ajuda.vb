@@ -54,7 +54,7 @@ Module Ajuda
     Private Sub Relogio_Tick(sender As Object, e As EventArgs) Handles Relogio.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If f.GetType().Name = "MessageBoxForm" Then
-                Mensagens.Add(String.Join(" ", f.Controls.Cast(Of Control)().Select(Function(c) c.Text)) & " " & f.Text)
+                Mensagens.Add(f.Text & ": " & CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f)))
                 f.DialogResult = If(Respostas.Count > 0, Respostas.Dequeue(), DialogResult.OK)
             End If
         Next
@@ -104,6 +104,40 @@ Module Ajuda
             Return t
         End Using
     End Function
+
+    ''' <summary>The program's main window as the program joins it (its default instance), open on a new database holding the seed.</summary>
+    Public Function AbrirPrincipal(Optional seed As String = "") As principal
+        Dim f = My.MyProject.Forms.principal
+        If Not f.IsDisposed Then f.Dispose()
+        SaveSetting(Application.ProductName, "Opcoes", "Autor", "")
+        DeleteSetting(Application.ProductName)
+        BancoNovo()
+        For Each comando In seed.Split({";"c}, StringSplitOptions.RemoveEmptyEntries)
+            Executar(comando)
+        Next
+        f = My.MyProject.Forms.principal
+        f.Show()
+        Esperar(100)
+        Return f
+    End Function
+
+    ''' <summary>Two PHP categories and one VB, with snippets; the second PHP category is empty.</summary>
+    Public Function Exemplo() As String
+        Dim hoje As String = CStr(Date.Today)
+        Return "insert into categorias (categoria, linguagem) values ('Banco', 'PHP');" &
+               "insert into categorias (categoria, linguagem) values ('Vazia', 'PHP');" &
+               "insert into categorias (categoria, linguagem) values ('Telas', 'VB,VB.NET');" &
+               "insert into codigos (idcategoria,titulo,codigofonte,anotacoes,tipo,linguagem,autor,criado,alterado) values (1,'Consulta com join','select * from a join b','Junta duas tabelas','SQL','PHP','Ana','" & hoje & "','" & hoje & "');" &
+               "insert into codigos (idcategoria,titulo,codigofonte,anotacoes,tipo,linguagem,autor,criado,alterado) values (1,'Conexao','$db = new PDO()','Abre a conexao','Classe','PHP','Ana','" & hoje & "','" & hoje & "');" &
+               "insert into codigos (idcategoria,titulo,codigofonte,anotacoes,tipo,linguagem,autor,criado,alterado) values (3,'Janela com join','Dim f As New Form','Uma janela','Outros','VB,VB.NET','Rui','" & hoje & "','" & hoje & "');" &
+               "insert into arquivos (idcodigo, arquivo) values (1, 'diagrama.png');" &
+               "insert into arquivos (idcodigo, arquivo) values (1, 'script.sql')"
+    End Function
+
+    ''' <summary>Raises a control's event as a user's action would, through its protected On... method.</summary>
+    Public Sub Disparar(controle As Object, metodo As String, args As EventArgs)
+        controle.GetType().GetMethod(metodo, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public, Nothing, {args.GetType()}, Nothing).Invoke(controle, {args})
+    End Sub
 
     Public Sub Executar(sql As String)
         Using c As New SqliteConnection("Data Source=" & Banco)
