@@ -718,7 +718,7 @@ Public Class codigo
     Private Sub lvArquivos_DoubleClick(sender As Object, e As System.EventArgs) Handles lvArquivos.DoubleClick
 
         If ExisteArquivo(lvArquivos.FocusedItem.Text) = True Then
-            preview.ImagemArquivo.Load(lvArquivos.FocusedItem.Text)
+            preview.ImagemArquivo.Load(lvArquivos.FocusedItem.Text.Replace("\", "/"))
             preview.ShowDialog()
         End If
 

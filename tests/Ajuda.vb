@@ -73,6 +73,29 @@ Module Ajuda
         espera.Start()
     End Sub
 
+    ''' <summary>Answers the next file dialog the program opens with the given path.</summary>
+    Public Sub EscolherArquivo(caminho As String)
+        Dim espera As New Timer() With {.Interval = 50}
+        AddHandler espera.Tick, Sub()
+                                    Dim f = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.GetType().Name = "DialogForm" AndAlso x.Visible)
+                                    If f Is Nothing Then Exit Sub
+                                    espera.Stop()
+                                    Dim todos = Descendentes(f).ToList()
+                                    todos.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = caminho
+                                    todos.OfType(Of Button)().First(Function(b) {"Open", "Save"}.Contains(b.Text.Replace("&", ""))).PerformClick()
+                                End Sub
+        espera.Start()
+    End Sub
+
+    Private Iterator Function Descendentes(c As Control) As IEnumerable(Of Control)
+        For Each filho As Control In c.Controls
+            Yield filho
+            For Each neto In Descendentes(filho)
+                Yield neto
+            Next
+        Next
+    End Function
+
     ''' <summary>Lets pending timers and messages run for a while.</summary>
     Public Sub Esperar(Optional ms As Integer = 300)
         Dim fim = Date.Now.AddMilliseconds(ms)
@@ -107,8 +130,12 @@ Module Ajuda
 
     ''' <summary>The program's main window as the program joins it (its default instance), open on a new database holding the seed.</summary>
     Public Function AbrirPrincipal(Optional seed As String = "") As principal
-        Dim f = My.MyProject.Forms.principal
-        If Not f.IsDisposed Then f.Dispose()
+        Dim formularios = My.MyProject.Forms
+        For Each campo In formularios.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public)
+            Dim aberto = TryCast(campo.GetValue(formularios), Form)
+            If aberto IsNot Nothing AndAlso Not aberto.IsDisposed Then aberto.Dispose()
+        Next
+        Dim f As principal
         SaveSetting(Application.ProductName, "Opcoes", "Autor", "")
         DeleteSetting(Application.ProductName)
         BancoNovo()
