@@ -36,7 +36,7 @@ Public Class codigo
 
     ''' <summary>
     ''' Set by whichever of the Tipo or Linguagem combos changed last. The custom highlighter in
-    ''' fastCodigo_TextChanged runs only while it equals "PHP".
+    ''' fastCodigo_TextChanged runs while it equals "PHP" or "ADVPL".
     ''' </summary>
     Dim lang As String = "PHP"
 
@@ -850,7 +850,7 @@ Public Class codigo
     End Sub
 
     Private Sub fastCodigo_TextChanged(sender As Object, e As TextChangedEventArgs) Handles fastCodigo.TextChanged
-        If lang = "PHP" Then
+        If lang = "PHP" Or lang = "ADVPL" Then
             CSharpSyntaxHighlight(e)
         End If
 

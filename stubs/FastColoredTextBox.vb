@@ -136,6 +136,9 @@ Namespace Global.FastColoredTextBoxNS
         Friend ReadOnly Marcas As New List(Of Tuple(Of Integer, Integer, Style))
         Private ReadOnly Estilos As New List(Of Style)
         Private Pintando As Boolean
+        Private ReadOnly Desfeitos As New Stack(Of String), Refeitos As New Stack(Of String)
+        Private Anterior As String = ""
+        Private Restaurando As Boolean
 
         Public Shadows Event TextChanged As EventHandler(Of TextChangedEventArgs)
 
@@ -236,8 +239,37 @@ Namespace Global.FastColoredTextBoxNS
         Protected Overrides Sub OnTextChanged(e As EventArgs)
             MyBase.OnTextChanged(e)
             If Pintando Then Return
+            If Not Restaurando AndAlso Text <> Anterior Then
+                Desfeitos.Push(Anterior)
+                Refeitos.Clear()
+            End If
+            Anterior = Text
             Marcas.Clear()
             OnTextChanged()
+        End Sub
+
+        ''' <summary>Undo and redo step through every change of the text, also those the program makes.</summary>
+        Public Shadows Sub Undo()
+            If Desfeitos.Count = 0 Then Return
+            Refeitos.Push(Text)
+            Restaurar(Desfeitos.Pop())
+        End Sub
+
+        Public Shadows Sub Redo()
+            If Refeitos.Count = 0 Then Return
+            Desfeitos.Push(Text)
+            Restaurar(Refeitos.Pop())
+        End Sub
+
+        Public Shadows Sub ClearUndo()
+            Desfeitos.Clear()
+            Refeitos.Clear()
+        End Sub
+
+        Private Sub Restaurar(texto As String)
+            Restaurando = True
+            Text = texto
+            Restaurando = False
         End Sub
 
         Public Sub OnSyntaxHighlight(args As TextChangedEventArgs)
