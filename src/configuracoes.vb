@@ -90,7 +90,7 @@ Public Class configuracoes
         End If
     End Sub
 
-    ''' <summary>Replaces the program's database with the chosen file, then reloads the languages and the tree.</summary>
+    ''' <summary>Replaces the program's database with the chosen file, then reloads the tree.</summary>
     Private Sub cmdImportar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdImportar.Click
         If ExisteArquivo(txtArquivoImportar.Text) = False Then
             MsgBox("Arquivo não encontrado!", MsgBoxStyle.Information, "Aviso")
@@ -101,7 +101,6 @@ Public Class configuracoes
         If MsgBox("A base de conhecimento atual será substituída por " & txtArquivoImportar.Text & "." & vbNewLine & "Deseja continuar?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Importar") = MsgBoxResult.Yes Then
             Try
                 File.Copy(txtArquivoImportar.Text, BancoDados, True)
-                principal.ListaLinguagens()
                 principal.vinculaDadosTreeView()
                 MsgBox("Base de conhecimento importada com sucesso!", MsgBoxStyle.Information, "Aviso")
             Catch ex As Exception
