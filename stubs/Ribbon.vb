@@ -182,7 +182,7 @@ Namespace Global.System.Windows.Forms
                 Item.Enabled = _Enabled
                 Item.Visible = _Visible
                 Item.ToolTipText = _ToolTip
-                Item.TextImageRelation = TextImageRelation.ImageAboveText
+                If Not TypeOf Item Is ToolStripMenuItem Then Item.TextImageRelation = TextImageRelation.ImageAboveText
                 AddHandler Item.Click, Sub() OnClick(EventArgs.Empty)
             End If
             Return Item

@@ -135,4 +135,32 @@ Public Class FerramentasTests
                  End Sub)
     End Sub
 
+    <Fact>
+    Public Sub J16_NotaAbertaDoDiscoERegistradaUmaVez()
+        NaJanela(Sub()
+                     Dim nota = Path.Combine(Path.GetTempPath(), "do-disco.bda")
+                     Using caixa As New RichTextBox() With {.Text = "Nota escrita fora"}
+                         caixa.SaveFile(nota)
+                     End Using
+                     Dim f = AbrirPrincipal()
+                     f.RibbonButton14.PerformClick()
+                     Dim b = My.MyProject.Forms.blocodeanotacao
+                     EscolherArquivo(nota)
+                     b.ToolStripButton10.PerformClick()
+                     Assert.Equal("Nota escrita fora", b.rtbBloco.Text)
+                     For Each vez In {1, 2}
+                         b.rtbBloco.AppendText(" " & vez)
+                         Responder(DialogResult.OK)
+                         b.ToolStripButton9.PerformClick()
+                         Esperar()
+                     Next
+                     Assert.Equal("gravado", b.lblID.Text)
+                     Assert.Equal(1L, Consulta("select count(*) from blocodenotas").Rows(0)(0))
+                     Using caixa As New RichTextBox()
+                         caixa.LoadFile(nota)
+                         Assert.Equal("Nota escrita fora 1 2", caixa.Text)
+                     End Using
+                 End Sub)
+    End Sub
+
 End Class
