@@ -34,7 +34,7 @@ Namespace Global.System.Windows.Forms
         ''' <summary>The document as readable text.</summary>
         Public Shared Function ParaTexto(html As String) As String
             Dim t As String = Regex.Replace(html, "<(script|style|title)[^>]*>.*?</\1>", "", RegexOptions.Singleline Or RegexOptions.IgnoreCase)
-            t = Regex.Replace(t, "\r?\n", " ")
+            t = Regex.Replace(Regex.Replace(t, ">\r?\n", ">"), "\r?\n", " ")
             t = Regex.Replace(t, "<img[^>]*src\s*=\s*['""]([^'""]*)['""][^>]*>", "[imagem: $1]", RegexOptions.IgnoreCase)
             t = Regex.Replace(t, "<a[^>]*href\s*=\s*['""]([^'""]*)['""][^>]*>(.*?)</a>", "$2 [$1]", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
             t = Regex.Replace(t, "<hr[^>]*>", vbLf & "----------------------------------------" & vbLf, RegexOptions.IgnoreCase)
