@@ -80,9 +80,9 @@ Public Class categoria
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         conect_banco.ConnectionString = strconn
         conect_banco.Open()
-        Dim strquery As String = "select * from categorias where categoria = ?"
+        Dim strquery As String = "select * from categorias where id = ?"
         Dim adp As New OleDbDataAdapter(strquery, conect_banco)
-        adp.SelectCommand.Parameters.AddWithValue("@categoria", txtCategoria.Text)
+        adp.SelectCommand.Parameters.AddWithValue("@id", CInt(txtCodigo.Text))
         ds.Reset() : adp.Fill(ds)
         dt = ds.Tables(0)
 

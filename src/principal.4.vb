@@ -569,6 +569,7 @@ Partial Public Class principal
 
         categoria.lblAcao.Text = "Editar"
         categoria.txtCategoria.Text = cID
+        categoria.txtCodigo.Text = tvCategorias.SelectedNode.Name
         categoria.ShowDialog()
     End Sub
 
@@ -597,13 +598,10 @@ Partial Public Class principal
                     Exit Sub
                 Next
 
-                ' This delete matches the category name taken from the node text, not its id.
-                ' Every category row with that name is removed, while the snippet check above used
-                ' the id.
-                Dim strsql As String = "delete from categorias where categoria = ?"
+                Dim strsql As String = "delete from categorias where id = ?"
 
                 Dim DataAdapter As New OleDbDataAdapter(strsql, conect_banco)
-                DataAdapter.SelectCommand.Parameters.AddWithValue("?", cID)
+                DataAdapter.SelectCommand.Parameters.AddWithValue("?", CInt(tvCategorias.SelectedNode.Name))
                 DataAdapter.Fill(ds)
                 ds.Reset()
                 conect_banco.Close()

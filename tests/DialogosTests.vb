@@ -29,39 +29,43 @@ Public Class DialogosTests
     End Sub
 
     <Fact>
-    Public Sub J04_EditarCategoria()
+    Public Sub J04_EditarCategoriaSoDaLinguagemEscolhida()
         NaJanela(Sub()
-                     Dim f = AbrirPrincipal(Exemplo())
+                     Dim f = AbrirPrincipal(Exemplo() & ";insert into categorias (categoria, linguagem) values ('Vazia', 'JAVA')")
                      f.txtTipoLinguagem.Text = "PHP"
                      f.tvCategorias.SelectedNode = f.tvCategorias.Nodes(1)
+                     Dim linguagem As String = Nothing
                      Responder(DialogResult.OK)
                      AoAbrir(Of categoria)(Sub(c)
                                                Esperar()
+                                               linguagem = c.txtLinguagem.Text
                                                c.txtCategoria.Text = "Vazia mesmo"
                                                c.cmdOk.PerformClick()
                                            End Sub)
                      f.EditarCategoria.PerformClick()
                      Assert.Equal("Aviso: Categoria alterada com sucesso!", Mensagens.Single())
-                     Assert.Equal({"Banco", "Vazia mesmo", "Telas"}, Categorias())
+                     Assert.Equal("PHP", linguagem)
+                     Assert.Equal({"Banco", "Vazia mesmo", "Telas", "Vazia"}, Categorias())
                  End Sub)
     End Sub
 
     <Fact>
-    Public Sub J05_ExcluirCategoriaSoQuandoVazia()
+    Public Sub J05_ExcluirCategoriaSoQuandoVaziaESoDaLinguagemEscolhida()
         NaJanela(Sub()
-                     Dim f = AbrirPrincipal(Exemplo())
+                     Dim f = AbrirPrincipal(Exemplo() & ";insert into categorias (categoria, linguagem) values ('Vazia', 'JAVA');" &
+                                            "insert into codigos (idcategoria,titulo,tipo,linguagem) values (4,'StringUtils','Classe','JAVA')")
                      f.txtTipoLinguagem.Text = "PHP"
                      f.tvCategorias.SelectedNode = f.tvCategorias.Nodes(0)
                      Responder(DialogResult.Yes, DialogResult.OK)
                      f.ExcluirCategoria.PerformClick()
                      Assert.StartsWith("Aviso: A categoria BANCO contém registros cadastrados.", Mensagens(1))
-                     Assert.Equal(3, Categorias().Length)
+                     Assert.Equal(4, Categorias().Length)
 
                      f.tvCategorias.SelectedNode = f.tvCategorias.Nodes(1)
                      Responder(DialogResult.Yes, DialogResult.OK)
                      f.ExcluirCategoria.PerformClick()
                      Assert.Equal("Aviso: Categoria excluida com sucesso!", Mensagens(1))
-                     Assert.Equal({"Banco", "Telas"}, Categorias())
+                     Assert.Equal({"Banco", "Telas", "Vazia"}, Categorias())
                      Assert.Equal(1, f.tvCategorias.Nodes.Count)
                  End Sub)
     End Sub
