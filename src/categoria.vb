@@ -82,7 +82,7 @@ Public Class categoria
         conect_banco.Open()
         Dim strquery As String = "select * from categorias where id = ?"
         Dim adp As New OleDbDataAdapter(strquery, conect_banco)
-        adp.SelectCommand.Parameters.AddWithValue("@id", CInt(txtCodigo.Text))
+        adp.SelectCommand.Parameters.AddWithValue("@id", CInt(Val(txtCodigo.Text)))
         ds.Reset() : adp.Fill(ds)
         dt = ds.Tables(0)
 
