@@ -272,6 +272,9 @@ Partial Class blocodeanotacao
         Me.txtProcurar.AcceptsTab = True
         Me.txtProcurar.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.SuggestAppend
         Me.txtProcurar.AutoToolTip = True
+        ' Mono lays a tool strip's text box out at the width of its text: these keep it at its size.
+        Me.txtProcurar.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
+        Me.txtProcurar.TextBox.MaximumSize = New System.Drawing.Size(100, 0)
         Me.txtProcurar.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtProcurar.Name = "txtProcurar"
         Me.txtProcurar.Size = New System.Drawing.Size(100, 25)

@@ -59,6 +59,8 @@ Public Class blocodeanotacao
             If IO.File.Exists(NomeArquivo) Then
                 Dim ArquivoSR As New IO.StreamReader(NomeArquivo)
                 Me.rtbBloco.Rtf = ArquivoSR.ReadToEnd()
+                ' Mono's RTF reader keeps the closing paragraph mark as a line break; Windows' drops it.
+                If Me.rtbBloco.Text.EndsWith(vbLf) Then Me.rtbBloco.Select(Me.rtbBloco.TextLength - 1, 1) : Me.rtbBloco.SelectedText = ""
                 ArquivoSR.Close()
                 StatusLabel.Text = "[Editar]"
                 lblID.Text = ""
@@ -93,7 +95,7 @@ Public Class blocodeanotacao
             rtbBloco.Focus()
         ElseIf StatusLabel.Text = "[Novo]" Then
             If openDialog.ShowDialog() = Windows.Forms.DialogResult.OK And openDialog.FileName.Length > 0 Then
-                rtbBloco.SaveFile(openDialog.FileName)
+                rtbBloco.SaveFile(openDialog.FileName, RichTextBoxStreamType.RichText)
                 Try
                     conn.ConnectionString = strconn
                     conn.Open()
@@ -119,11 +121,11 @@ Public Class blocodeanotacao
                 End Try
             End If
         ElseIf StatusLabel.Text = "[Editar]" And lblID.Text = "gravado" Then
-            rtbBloco.SaveFile(lblArquivo.Text)
+            rtbBloco.SaveFile(lblArquivo.Text, RichTextBoxStreamType.RichText)
             Asterisco.Text = ""
             MsgBox("O arquivo foi salvo!", MsgBoxStyle.Information, "Aviso")
         ElseIf StatusLabel.Text = "[Editar]" And lblID.Text = "" Then
-            rtbBloco.SaveFile(lblArquivo.Text)
+            rtbBloco.SaveFile(lblArquivo.Text, RichTextBoxStreamType.RichText)
             Asterisco.Text = ""
             Try
                 conn.ConnectionString = strconn
@@ -165,7 +167,7 @@ Public Class blocodeanotacao
             End Try
 
         ElseIf StatusLabel.Text = "[Editar]" And lblID.Text <> "" And lblID.Text <> "gravado" Then
-            rtbBloco.SaveFile(lblArquivo.Text)
+            rtbBloco.SaveFile(lblArquivo.Text, RichTextBoxStreamType.RichText)
             Try
                 conn.ConnectionString = strconn
                 conn.Open()
@@ -251,6 +253,8 @@ Public Class blocodeanotacao
         If IO.File.Exists(NomeArquivo) Then
             Dim ArquivoSR As New IO.StreamReader(NomeArquivo)
             Me.rtbBloco.Rtf = ArquivoSR.ReadToEnd()
+            ' Mono's RTF reader keeps the closing paragraph mark as a line break; Windows' drops it.
+            If Me.rtbBloco.Text.EndsWith(vbLf) Then Me.rtbBloco.Select(Me.rtbBloco.TextLength - 1, 1) : Me.rtbBloco.SelectedText = ""
             ArquivoSR.Close()
             StatusLabel.Text = "[Editar]"
             ' A numeric lblID sends the next save to the update branch.
@@ -392,10 +396,11 @@ Public Class blocodeanotacao
         End If
 
         If startindex >= 0 Then
-            rtbBloco.SelectionColor = Color.Red
             ' Set the end index to be the searched item (Length), from the start index
             EndIndex = txtProcurar.Text.Length
             rtbBloco.Select(startindex, EndIndex)
+            ' Mono's Find does not select the match as Windows' does: the colour follows the Select.
+            rtbBloco.SelectionColor = Color.Red
             ' start moves past the match, so the next click or F3 finds the following occurrence.
             start = startindex + EndIndex
         End If
@@ -405,9 +410,10 @@ Public Class blocodeanotacao
 
         ' Unselect the previously searched string
         If searchStart > 0 AndAlso searchEnd > 0 AndAlso indexOfSearchText >= 0 Then
-            ' Undo reverts the last change in rtbBloco, which after a search is the red colour set
-            ' on the match. indexOfSearchText >= 0 means the previous search found something.
-            rtbBloco.Undo()
+            ' The previous match gets the text's own colour back. indexOfSearchText >= 0 means the
+            ' previous search found something.
+            rtbBloco.Select(indexOfSearchText, txtToSearch.Length)
+            rtbBloco.SelectionColor = rtbBloco.ForeColor
         End If
 
         ' Set the return value to -1 by default.

@@ -315,7 +315,7 @@ Namespace Global.System.Windows.Forms
     Public Class RibbonTextBox
         Inherits RibbonItem
 
-        Private ReadOnly Caixa As New ToolStripTextBox()
+        Private ReadOnly Caixa As New ToolStripTextBox() With {.AutoSize = False}
 
         Public Property TextBoxText As String
             Get

@@ -108,6 +108,12 @@ Public Class FerramentasTests
                      b.rtbBloco.Select(0, 8)
                      b.ToolStripButton3.PerformClick()
                      Assert.True(b.rtbBloco.SelectionFont.Bold)
+                     b.txtProcurar.Text = "a"
+                     Disparar(b.rtbBloco, "OnKeyDown", New KeyEventArgs(Keys.F3))
+                     Disparar(b.rtbBloco, "OnKeyDown", New KeyEventArgs(Keys.F3))
+                     Assert.Equal(17, b.rtbBloco.SelectionStart)
+                     Assert.Equal("Lembrete da reuniao de sexta", b.rtbBloco.Text)
+                     Assert.Equal({Color.Black.ToArgb(), Color.Red.ToArgb()}, {Cor(b.rtbBloco, "a r").ToArgb(), Cor(b.rtbBloco, "ao").ToArgb()})
                      b.txtProcurar.Text = "sexta"
                      Disparar(b.rtbBloco, "OnKeyDown", New KeyEventArgs(Keys.F3))
                      Assert.Equal("sexta", b.rtbBloco.SelectedText)
@@ -116,6 +122,7 @@ Public Class FerramentasTests
                      b.ToolStripButton9.PerformClick()
                      Esperar()
                      Assert.Equal(1L, Consulta("select count(*) from blocodenotas").Rows(0)(0))
+                     Assert.StartsWith("{\rtf", File.ReadAllText(nota))
 
                      Dim pagina As String = Nothing
                      AoAbrir(Of Imprimir)(Sub(i)
@@ -140,7 +147,7 @@ Public Class FerramentasTests
         NaJanela(Sub()
                      Dim nota = Path.Combine(Path.GetTempPath(), "do-disco.bda")
                      Using caixa As New RichTextBox() With {.Text = "Nota escrita fora"}
-                         caixa.SaveFile(nota)
+                         caixa.SaveFile(nota, RichTextBoxStreamType.RichText)
                      End Using
                      Dim f = AbrirPrincipal()
                      f.RibbonButton14.PerformClick()
@@ -156,10 +163,9 @@ Public Class FerramentasTests
                      Next
                      Assert.Equal("gravado", b.lblID.Text)
                      Assert.Equal(1L, Consulta("select count(*) from blocodenotas").Rows(0)(0))
-                     Using caixa As New RichTextBox()
-                         caixa.LoadFile(nota)
-                         Assert.Equal("Nota escrita fora 1 2", caixa.Text)
-                     End Using
+                     EscolherArquivo(nota)
+                     b.ToolStripButton10.PerformClick()
+                     Assert.Equal("Nota escrita fora 1 2", b.rtbBloco.Text)
                  End Sub)
     End Sub
 
