@@ -1,9 +1,11 @@
 ' Stand-in for the FastColoredTextBox library (namespace FastColoredTextBoxNS), which no package
 ' registry serves. Written from this program's own calls: an editable RichTextBox that colours the
 ' matches of the patterns the program sets (TextStyle, MarkerStyle), raises TextChanged with the
-' changed range, finds and replaces, prints with a preview, exports HTML and opens files. Folding
-' and the library's own per-language keyword colouring are not rebuilt; the properties that only
-' the designers set are kept and draw nothing.
+' changed range, finds and replaces, prints with a preview, exports HTML and opens files. Language
+' colours, under the program's own patterns, the comments (green), strings (brown), numbers
+' (magenta) and a short list of keywords (blue; HTML: tag names blue, attribute names maroon) of
+' CSharp, VB, HTML, SQL, PHP and JS; Custom colours nothing. Folding is not rebuilt; the
+' properties that only the designers set are kept and draw nothing.
 Imports System.ComponentModel
 Imports System.Drawing.Printing
 Imports System.IO
@@ -143,6 +145,44 @@ Namespace Global.FastColoredTextBoxNS
         Public Shadows Event TextChanged As EventHandler(Of TextChangedEventArgs)
 
         Public Property Language As Language
+
+        ''' <summary>The styles that Language colours with, by the name of the pattern's group.</summary>
+        Private Shared ReadOnly Cores As New Dictionary(Of String, Style) From {
+            {"comentario", New TextStyle(Brushes.Green, Nothing, FontStyle.Italic)},
+            {"texto", New TextStyle(Brushes.Brown, Nothing, FontStyle.Italic)},
+            {"numero", New TextStyle(Brushes.Magenta, Nothing, FontStyle.Regular)},
+            {"palavra", New TextStyle(Brushes.Blue, Nothing, FontStyle.Regular)},
+            {"atributo", New TextStyle(Brushes.Maroon, Nothing, FontStyle.Regular)}}
+
+        Private Const ComentarioC As String = "//.*|/\*[\s\S]*?(?:\*/|\z)"
+        Private Const TextoC As String = "@?""(?:\\.|[^""\\\n])*""|'(?:\\.|[^'\\\n])*'"
+
+        ''' <summary>One pattern a language: at each place, the first of comment, string, number or keyword that starts there takes it.</summary>
+        Private Shared ReadOnly Sintaxes As New Dictionary(Of Language, Regex) From {
+            {Language.CSharp, Sintaxe(ComentarioC, TextoC, "abstract|bool|break|case|catch|char|class|const|continue|default|define|do|double|else|enum|false|float|for|foreach|if|include|int|long|namespace|new|null|private|protected|public|return|static|string|struct|switch|this|throw|true|try|typedef|unsigned|using|var|void|while", RegexOptions.None)},
+            {Language.VB, Sintaxe("'.*|\bREM\b.*", """(?:""""|[^""\n])*""", "And|As|Boolean|ByRef|ByVal|Call|Case|Catch|Class|Const|Dim|Do|Each|Else|ElseIf|End|Exit|False|For|Function|If|Imports|In|Integer|Is|Loop|Me|Module|New|Next|Not|Nothing|Or|Private|Property|Public|Return|Select|Set|Shared|String|Sub|Then|To|True|Try|While|With", RegexOptions.IgnoreCase)},
+            {Language.SQL, Sintaxe("--.*|/\*[\s\S]*?(?:\*/|\z)", "'(?:''|[^'])*'", "add|alter|and|as|asc|begin|by|create|delete|desc|distinct|drop|end|exec|from|group|having|in|inner|insert|into|is|join|left|like|not|null|on|or|order|procedure|right|select|set|table|top|union|update|values|view|where", RegexOptions.IgnoreCase)},
+            {Language.PHP, Sintaxe(ComentarioC & "|#.*", TextoC, "array|as|break|case|class|const|echo|else|elseif|extends|false|for|foreach|function|global|if|include|isset|new|null|private|public|require|return|static|switch|true|while", RegexOptions.IgnoreCase)},
+            {Language.JS, Sintaxe(ComentarioC, TextoC & "|`[^`]*`", "break|case|catch|class|const|else|export|extends|false|final|for|function|if|implements|import|let|new|null|package|private|protected|public|return|static|super|switch|this|throw|true|try|typeof|var|void|while", RegexOptions.None)},
+            {Language.HTML, New Regex("(?<comentario><!--[\s\S]*?(?:-->|\z))|(?<=</?)(?<palavra>[A-Za-z][\w:-]*)|(?<atributo>\b[A-Za-z][\w:-]*(?=\s*=))|(?<==\s*)(?<texto>""[^""]*""|'[^']*')|(?<numero>\b\d+(?:\.\d+)?\b)")}}
+
+        Private Shared Function Sintaxe(comentario As String, texto As String, palavras As String, opcoes As RegexOptions) As Regex
+            Return New Regex("(?<comentario>" & comentario & ")|(?<texto>" & texto & ")|(?<numero>\b(?:0x[0-9a-fA-F]+|\d+(?:\.\d+)?)\b)|(?<palavra>\b(?:" & palavras & ")\b)", opcoes)
+        End Function
+
+        ''' <summary>Puts the marks of Language first, under the program's own, in place of its previous ones.</summary>
+        Private Sub Realcar()
+            Marcas.RemoveAll(Function(marca) Cores.ContainsValue(marca.Item3))
+            Dim padrao As Regex = Nothing
+            If Not Sintaxes.TryGetValue(Language, padrao) Then Return
+            Dim novas As New List(Of Tuple(Of Integer, Integer, Style))
+            For Each m As Match In padrao.Matches(Text)
+                For Each cor In Cores
+                    If m.Groups(cor.Key).Success Then novas.Add(Tuple.Create(m.Groups(cor.Key).Index, m.Groups(cor.Key).Length, cor.Value))
+                Next
+            Next
+            Marcas.InsertRange(0, novas)
+        End Sub
         Public Property IsChanged As Boolean
         Public Property CommentPrefix As String
         Public Property LeftBracket As Char
@@ -245,6 +285,8 @@ Namespace Global.FastColoredTextBoxNS
             End If
             Anterior = Text
             Marcas.Clear()
+            Realcar()
+            Pintar()
             OnTextChanged()
         End Sub
 
@@ -273,6 +315,7 @@ Namespace Global.FastColoredTextBoxNS
         End Sub
 
         Public Sub OnSyntaxHighlight(args As TextChangedEventArgs)
+            Realcar()
             Pintar()
         End Sub
 

@@ -34,9 +34,9 @@ Public Class PrincipalTests
     End Sub
 
     <Fact>
-    Public Sub J07_CategoriaListaCodigosECodigoMostraNotaEAnexos()
+    Public Sub J07_CategoriaListaCodigosECodigoMostraNotaAnexosECores()
         NaJanela(Sub()
-                     Dim f = AbrirPrincipal(Exemplo())
+                     Dim f = AbrirPrincipal(Exemplo() & ";update codigos set tipo = 'VB' where id = 3")
                      f.txtTipoLinguagem.Text = "PHP"
                      f.tvCategorias.SelectedNode = f.tvCategorias.Nodes(0)
                      Assert.True(f.NovoCodigo.Enabled)
@@ -55,6 +55,11 @@ Public Class PrincipalTests
                      Disparar(f.lvDetalhes, "OnDoubleClick", EventArgs.Empty)
                      Assert.Equal("$db = new PDO()", f.fastCodigo.Text)
                      Assert.Contains("Abre a conexao", f.wbNote.DocumentText)
+
+                     f.txtTipoLinguagem.Text = "VB,VB.NET"
+                     f.tvCategorias.SelectedNode = f.tvCategorias.Nodes(0).Nodes(0)
+                     f.fastCodigo.Select(0, 3)
+                     Assert.Equal(Color.Blue.ToArgb(), CType(f.fastCodigo, RichTextBox).SelectionColor.ToArgb())
                  End Sub)
     End Sub
 
