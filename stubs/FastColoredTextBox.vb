@@ -141,6 +141,8 @@ Namespace Global.FastColoredTextBoxNS
         Private ReadOnly Desfeitos As New Stack(Of String), Refeitos As New Stack(Of String)
         Private Anterior As String = ""
         Private Restaurando As Boolean
+        ''' <summary>True while TextChanged runs: the styles its handlers set are shown once, after it.</summary>
+        Private Adiando As Boolean
 
         Public Shadows Event TextChanged As EventHandler(Of TextChangedEventArgs)
 
@@ -183,6 +185,7 @@ Namespace Global.FastColoredTextBoxNS
             Next
             Marcas.InsertRange(0, novas)
         End Sub
+
         Public Property IsChanged As Boolean
         Public Property CommentPrefix As String
         Public Property LeftBracket As Char
@@ -273,7 +276,13 @@ Namespace Global.FastColoredTextBoxNS
         ''' <summary>Raises TextChanged for the whole text.</summary>
         Public Overloads Sub OnTextChanged()
             IsChanged = True
-            RaiseEvent TextChanged(Me, New TextChangedEventArgs(Range))
+            Adiando = True
+            Try
+                RaiseEvent TextChanged(Me, New TextChangedEventArgs(Range))
+            Finally
+                Adiando = False
+            End Try
+            Pintar()
         End Sub
 
         Protected Overrides Sub OnTextChanged(e As EventArgs)
@@ -286,7 +295,6 @@ Namespace Global.FastColoredTextBoxNS
             Anterior = Text
             Marcas.Clear()
             Realcar()
-            Pintar()
             OnTextChanged()
         End Sub
 
@@ -339,25 +347,68 @@ Namespace Global.FastColoredTextBoxNS
             Return achado
         End Function
 
-        ''' <summary>Shows the colours of the styled ranges; the rest of the text keeps the box's font and colour.</summary>
+        ''' <summary>
+        ''' Shows the colours of the styled ranges; the rest of the text keeps the box's font and colour.
+        ''' The text goes back into the box once, as RTF, since Mono's RichTextBox lays the whole text
+        ''' out again for every selection that changes colour.
+        ''' </summary>
         Friend Sub Pintar()
-            If Pintando Then Return
+            If Pintando OrElse Adiando Then Return
             Pintando = True
             Dim inicio As Integer = SelectionStart, tamanho As Integer = SelectionLength
             Try
-                SelectAll()
-                MyBase.SelectionColor = ForeColor
-                MyBase.SelectionBackColor = BackColor
-                SelectionFont = Font
+                Dim texto As String = Text
+                Dim cor(texto.Length - 1) As Color, estilo(texto.Length - 1) As FontStyle
+                For i = 0 To texto.Length - 1
+                    cor(i) = ForeColor
+                    estilo(i) = Font.Style
+                Next
                 For Each marca In Marcas
-                    [Select](marca.Item1, marca.Item2)
-                    If TypeOf marca.Item3 Is TextStyle Then
-                        Dim s As TextStyle = marca.Item3
-                        If TypeOf s.ForeBrush Is SolidBrush Then MyBase.SelectionColor = CType(s.ForeBrush, SolidBrush).Color
-                        SelectionFont = New Font(Font, s.FontStyle)
-                    ElseIf TypeOf CType(marca.Item3, MarkerStyle).BackgroundBrush Is SolidBrush Then
-                        MyBase.SelectionBackColor = CType(CType(marca.Item3, MarkerStyle).BackgroundBrush, SolidBrush).Color
+                    Dim s As TextStyle = TryCast(marca.Item3, TextStyle)
+                    If s Is Nothing Then Continue For
+                    For i = marca.Item1 To Math.Min(marca.Item1 + marca.Item2, texto.Length) - 1
+                        If TypeOf s.ForeBrush Is SolidBrush Then cor(i) = CType(s.ForeBrush, SolidBrush).Color
+                        estilo(i) = s.FontStyle
+                    Next
+                Next
+                Dim cores As New List(Of Color)
+                Dim corpo As New StringBuilder()
+                Dim muda As Func(Of Integer, Boolean) = Function(i) i = 0 OrElse i = texto.Length OrElse cor(i) <> cor(i - 1) OrElse estilo(i) <> estilo(i - 1)
+                For i = 0 To texto.Length - 1
+                    If muda(i) Then
+                        If Not cores.Contains(cor(i)) Then cores.Add(cor(i))
+                        corpo.Append("\plain\f0\fs" & CInt(Font.SizeInPoints * 2) & "\cf" & cores.IndexOf(cor(i)) + 1 &
+                                     If(estilo(i).HasFlag(FontStyle.Bold), "\b", "") & If(estilo(i).HasFlag(FontStyle.Italic), "\i", "") &
+                                     If(estilo(i).HasFlag(FontStyle.Underline), "\ul", "") & " ")
                     End If
+                    Dim c As Char = texto(i)
+                    If c = "\"c Or c = "{"c Or c = "}"c Then
+                        corpo.Append("\" & c)
+                    ElseIf c = vbLf Then
+                        corpo.Append("\par" & vbLf)
+                    ElseIf c = vbTab Then
+                        corpo.Append("\tab ")
+                    ElseIf AscW(c) < 32 Or AscW(c) > 126 Then
+                        corpo.Append("\u" & AscW(c) & "?")
+                    Else
+                        corpo.Append(c)
+                    End If
+                Next
+                MyBase.Rtf = "{\rtf1\ansi\deff0{\fonttbl{\f0 " & Font.Name & ";}}{\colortbl ;" &
+                             String.Concat(cores.Select(Function(x) "\red" & x.R & "\green" & x.G & "\blue" & x.B & ";")) & "}" & corpo.ToString() & "}"
+                ' Mono's RTF reader gives a run one character long inside a line the format of the run
+                ' before it: those are set here.
+                For i = 1 To texto.Length - 1
+                    If Not (muda(i) And muda(i + 1)) Or Char.IsWhiteSpace(texto(i)) Then Continue For
+                    [Select](i, 1)
+                    If cor(i) <> cor(i - 1) Then MyBase.SelectionColor = cor(i)
+                    If estilo(i) <> estilo(i - 1) Then SelectionFont = New Font(Font, estilo(i))
+                Next
+                For Each marca In Marcas
+                    Dim m As MarkerStyle = TryCast(marca.Item3, MarkerStyle)
+                    If m Is Nothing OrElse Not TypeOf m.BackgroundBrush Is SolidBrush Then Continue For
+                    [Select](marca.Item1, marca.Item2)
+                    MyBase.SelectionBackColor = CType(m.BackgroundBrush, SolidBrush).Color
                 Next
                 [Select](inicio, tamanho)
             Finally
