@@ -8,7 +8,7 @@ Public Class Crypto
     Public Shared Function Encrypt(ByVal stringToEncrypt As String, ByVal key As String) As String
         DES.Key = MD5Hash(key)
         DES.Mode = CipherMode.ECB
-        Dim Buffer As Byte() = System.Text.ASCIIEncoding.ASCII.GetBytes(stringToEncrypt)
+        Dim Buffer As Byte() = System.Text.Encoding.UTF8.GetBytes(stringToEncrypt)
         Return Convert.ToBase64String(DES.CreateEncryptor().TransformFinalBlock(Buffer, 0, Buffer.Length))
     End Function
     Public Shared Function Decrypt(ByVal encryptedString As String, ByVal key As String) As String
@@ -16,7 +16,7 @@ Public Class Crypto
             DES.Key = MD5Hash(key)
             DES.Mode = CipherMode.ECB
             Dim Buffer As Byte() = Convert.FromBase64String(encryptedString)
-            Return System.Text.ASCIIEncoding.ASCII.GetString(DES.CreateDecryptor().TransformFinalBlock(Buffer, 0, Buffer.Length))
+            Return System.Text.Encoding.UTF8.GetString(DES.CreateDecryptor().TransformFinalBlock(Buffer, 0, Buffer.Length))
         Catch ex As Exception
             Return "Invalid Key"
         End Try

@@ -16,7 +16,7 @@ Partial Public Class principal
 
         Dim OpcaoMinimizar As Boolean = GetSetting(Application.ProductName, "Opcoes", "MinimizarX", False)
 
-        If OpcaoMinimizar Then
+        If OpcaoMinimizar And e.CloseReason = CloseReason.UserClosing Then
             Me.WindowState = FormWindowState.Minimized
             e.Cancel = True
         Else
@@ -416,7 +416,7 @@ Partial Public Class principal
 
                 conect_banco.Open()
 
-                sql = "select * from codigos where " & "" & " = " & tvCategorias.SelectedNode.Name
+                sql = "select * from codigos where idcategoria = " & tvCategorias.SelectedNode.Name
 
                 With Me
                     da = New OleDb.OleDbDataAdapter(sql, conect_banco)
@@ -434,10 +434,10 @@ Partial Public Class principal
                     Next
                 End With
 
-                sql = "delete from categorias where categoria = ?"
+                sql = "delete from categorias where id = ?"
                 With Me
                     da = New OleDb.OleDbDataAdapter(sql, conect_banco)
-                    da.SelectCommand.Parameters.AddWithValue("@categoria", titulo)
+                    da.SelectCommand.Parameters.AddWithValue("@id", CInt(tvCategorias.SelectedNode.Name))
                     da.Fill(ds)
                     ds.Reset()
                 End With
@@ -451,6 +451,7 @@ Partial Public Class principal
 
             Catch ex As Exception
                 MsgBox("Erro: " & ex.Source & "|" & ex.Message)
+                conect_banco.Close()
             End Try
 
         End If

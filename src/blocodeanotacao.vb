@@ -59,6 +59,7 @@ Public Class blocodeanotacao
             If IO.File.Exists(NomeArquivo) Then
                 Dim ArquivoSR As New IO.StreamReader(NomeArquivo)
                 Me.rtbBloco.Rtf = ArquivoSR.ReadToEnd()
+                If Err.Number <> 0 Then ArquivoSR.Close() : MsgBox("Erro: Abrir|" & Err.Description) : Exit Sub
                 ' Mono's RTF reader keeps the closing paragraph mark as a line break; Windows' drops it.
                 If Me.rtbBloco.Text.EndsWith(vbLf) Then Me.rtbBloco.Select(Me.rtbBloco.TextLength - 1, 1) : Me.rtbBloco.SelectedText = ""
                 ArquivoSR.Close()
@@ -112,6 +113,7 @@ Public Class blocodeanotacao
                     conn.Close()
                     Call ListaArquivos()
                     StatusLabel.Text = "[Editar]"
+                    lblID.Text = "gravado"
                     lblArquivo.Text = openDialog.FileName
                     Asterisco.Text = ""
                     MsgBox("O arquivo foi salvo!", MsgBoxStyle.Information, "Aviso")
@@ -234,6 +236,7 @@ Public Class blocodeanotacao
             connex.Close()
         Catch ex As Exception
             MsgBox("Erro : " & ex.Message)
+            connex.Close()
         End Try
     End Sub
     Private Sub lvDetalhes_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvDetalhes.DoubleClick
@@ -253,6 +256,7 @@ Public Class blocodeanotacao
         If IO.File.Exists(NomeArquivo) Then
             Dim ArquivoSR As New IO.StreamReader(NomeArquivo)
             Me.rtbBloco.Rtf = ArquivoSR.ReadToEnd()
+            If Err.Number <> 0 Then ArquivoSR.Close() : MsgBox("Erro: Abrir|" & Err.Description) : Exit Sub
             ' Mono's RTF reader keeps the closing paragraph mark as a line break; Windows' drops it.
             If Me.rtbBloco.Text.EndsWith(vbLf) Then Me.rtbBloco.Select(Me.rtbBloco.TextLength - 1, 1) : Me.rtbBloco.SelectedText = ""
             ArquivoSR.Close()
@@ -291,6 +295,7 @@ Public Class blocodeanotacao
 
             If System.IO.File.Exists(fileName) Then
                 System.IO.File.Delete(fileName)
+                If Err.Number <> 0 Then MsgBox("Erro: Excluir|" & Err.Description) : Exit Sub
                 ' The row is removed whether or not the file still exists on disk.
                 Call ApagarArquivo(fileName, fileID)
             Else
@@ -302,10 +307,9 @@ Public Class blocodeanotacao
                 lblID.Text = ""
                 lblArquivo.Text = ""
                 Asterisco.Text = ""
+                ' Only the deleted note's editor is reset to a new note.
+                ToolStripButton7.PerformClick()
             End If
-            ' This always resets the editor to a new note, even when the deleted file was not the
-            ' one open.
-            ToolStripButton7.PerformClick()
             MsgBox("Arquivo Excluido")
             Call ListaArquivos()
         End If
@@ -397,7 +401,7 @@ Public Class blocodeanotacao
 
         If startindex >= 0 Then
             ' Set the end index to be the searched item (Length), from the start index
-            EndIndex = txtProcurar.Text.Length
+            EndIndex = txtProcurar.Text.Trim.Length
             rtbBloco.Select(startindex, EndIndex)
             ' Mono's Find does not select the match as Windows' does: the colour follows the Select.
             rtbBloco.SelectionColor = Color.Red

@@ -41,6 +41,7 @@ Public Class categoria
                 Me.Close()
             Catch ex As Exception
                 MsgBox("Erro: " + ex.Source + "|" + ex.Message)
+                conect_banco.Close()
             End Try
         Else
             Try
@@ -58,6 +59,7 @@ Public Class categoria
                 Me.Close()
             Catch ex As Exception
                 MsgBox("Erro: " + ex.Source + "|" + ex.Message)
+                conect_banco.Close()
             End Try
         End If
     End Sub
@@ -78,20 +80,25 @@ Public Class categoria
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        conect_banco.ConnectionString = strconn
-        conect_banco.Open()
-        Dim strquery As String = "select * from categorias where id = ?"
-        Dim adp As New OleDbDataAdapter(strquery, conect_banco)
-        adp.SelectCommand.Parameters.AddWithValue("@id", CInt(Val(txtCodigo.Text)))
-        ds.Reset() : adp.Fill(ds)
-        dt = ds.Tables(0)
-
-        For Each dr In dt.Rows
-            txtCodigo.Text = dr.Item("id")
-            txtLinguagem.Text = dr.Item("linguagem")
-        Next
-        conect_banco.Close()
         Timer1.Enabled = False
+        Try
+            conect_banco.ConnectionString = strconn
+            conect_banco.Open()
+            Dim strquery As String = "select * from categorias where id = ?"
+            Dim adp As New OleDbDataAdapter(strquery, conect_banco)
+            adp.SelectCommand.Parameters.AddWithValue("@id", CInt(Val(txtCodigo.Text)))
+            ds.Reset() : adp.Fill(ds)
+            dt = ds.Tables(0)
+
+            For Each dr In dt.Rows
+                txtCodigo.Text = dr.Item("id")
+                txtLinguagem.Text = dr.Item("linguagem")
+            Next
+            conect_banco.Close()
+        Catch ex As Exception
+            MsgBox("Erro: " + ex.Source + "|" + ex.Message)
+            conect_banco.Close()
+        End Try
     End Sub
 
     Public Sub ListaLinguagens()

@@ -487,7 +487,7 @@ Public Class codigo
             rtbNote.ForeColor = Color.Black
             FastNote.ForeColor = Color.Black
 
-            If Mid$(row.Item("codigofonte"), 1, 5) = "\rtf1" Then
+            If Mid$(row.Item("codigofonte"), 1, 6) = "{\rtf1" Then
                 fastCodigo.Text = funcoes.ConvertRtfToText((row.Item("codigofonte")))
             Else
                 fastCodigo.Text = (row.Item("codigofonte"))
@@ -865,8 +865,8 @@ Public Class codigo
     Private Sub CSharpSyntaxHighlight(ByVal e As TextChangedEventArgs)
         fastCodigo.LeftBracket = "("c
         fastCodigo.RightBracket = ")"c
-        fastCodigo.LeftBracket2 = "\x0"
-        fastCodigo.RightBracket2 = "\x0"
+        fastCodigo.LeftBracket2 = ControlChars.NullChar
+        fastCodigo.RightBracket2 = ControlChars.NullChar
 
         'clear style of changed range
         e.ChangedRange.ClearStyle(BlueStyle, BoldStyle, GrayStyle, MagentaStyle, GreenStyle, BrownStyle)

@@ -93,12 +93,14 @@ Module criarbanco
 
             MessageBox.Show(ex.Message, "OleDbException")
 
+            connection.Close()
             Exit Sub
 
 
         Catch ex As Exception
 
             MessageBox.Show(ex.Message, "GeneralException")
+            connection.Close()
             Exit Sub
 
         End Try
@@ -128,12 +130,14 @@ Module criarbanco
 
             MessageBox.Show(ex.Message, "OleDbException")
 
+            connection.Close()
             Exit Sub
 
 
         Catch ex As Exception
 
             MessageBox.Show(ex.Message, "GeneralException")
+            connection.Close()
             Exit Sub
 
         End Try
@@ -159,12 +163,14 @@ Module criarbanco
 
             MessageBox.Show(ex.Message, "OleDbException")
 
+            connection.Close()
             Exit Sub
 
 
         Catch ex As Exception
 
             MessageBox.Show(ex.Message, "GeneralException")
+            connection.Close()
             Exit Sub
 
         End Try
@@ -195,12 +201,14 @@ Module criarbanco
 
             MessageBox.Show(ex.Message, "OleDbException")
 
+            connection.Close()
             Exit Sub
 
 
         Catch ex As Exception
 
             MessageBox.Show(ex.Message, "GeneralException")
+            connection.Close()
             Exit Sub
 
         End Try
@@ -230,12 +238,14 @@ Module criarbanco
 
             MessageBox.Show(ex.Message, "OleDbException")
 
+            connection.Close()
             Exit Sub
 
 
         Catch ex As Exception
 
             MessageBox.Show(ex.Message, "GeneralException")
+            connection.Close()
             Exit Sub
 
         End Try
@@ -368,12 +378,14 @@ Module criarbanco
 
             MessageBox.Show(ex.Message, "Inserir linguagens")
 
+            connection.Close()
             Exit Sub
 
 
         Catch ex As Exception
 
             MessageBox.Show(ex.Message, "Inserir linguagens|GeneralException")
+            connection.Close()
             Exit Sub
 
         End Try
@@ -409,12 +421,14 @@ Module criarbanco
 
             MessageBox.Show(ex.Message, "OleDbException")
 
+            connection.Close()
             Return False
 
         Catch ex As Exception
 
             MessageBox.Show(ex.Message, "GeneralException")
 
+            connection.Close()
             Return False
 
         End Try
@@ -505,12 +519,14 @@ Module criarbanco
 
             MessageBox.Show(ex.Message, "Inserir Tipos")
 
+            connection.Close()
             Exit Sub
 
 
         Catch ex As Exception
 
             MessageBox.Show(ex.Message, "Inserir Tipos|GeneralException")
+            connection.Close()
             Exit Sub
 
         End Try

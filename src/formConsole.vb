@@ -20,6 +20,7 @@ Public Class formConsole
         MyProcess = New Process
         With MyProcess.StartInfo
             .FileName = "CMD.EXE"
+            .WorkingDirectory = Application.StartupPath
             .UseShellExecute = False
             .CreateNoWindow = True
             .RedirectStandardInput = True
@@ -33,11 +34,12 @@ Public Class formConsole
         MyProcess.BeginErrorReadLine()     'Esse é necessário para que seja saída de erro seja capturada
         MyProcess.BeginOutputReadLine()    'Esse é necessário para que seja saída padrão seja capturada
         AppendOutputText("Iniciando processo: " + MyProcess.StartTime.ToString())
-        ' Close does not leave this handler, so the file check below still runs after this
-        ' message. With the defaults, only an empty executable setting can reach this branch.
+        ' Close does not leave this handler, so Exit Sub skips the file check below. With the
+        ' defaults, only an empty executable setting can reach this branch.
         If _executavel = "" Or _compilador = "" Or _saida = "" Then
             MsgBox("Verifique se o executável do compilador foi informado e seus parametros!", MsgBoxStyle.Exclamation, "Atenção")
             Me.Close()
+            Exit Sub
         End If
         If ExisteArquivo(_executavel) = False Then
             MsgBox("Não encontramos o compilador, verifique!", MsgBoxStyle.Exclamation, "Atenção")
@@ -67,15 +69,14 @@ Public Class formConsole
         _executavel = GetSetting(Application.ProductName, "Compilador", "Executavel", "")
         _compilador = GetSetting(Application.ProductName, "Compilador", "Compilador", "-c")
         _saida = GetSetting(Application.ProductName, "Compilador", "Objeto", "-o")
-        ' Only the bare name is kept, e.g. "C:\MinGW\bin\g++.exe" becomes "g++". The shell
-        ' resolves it by name, so the compiler's folder must be on PATH.
-        _caminho_arquivo = Path.GetFileNameWithoutExtension(_executavel)
+        ' The full path, in quotes, so the compiler's folder need not be on PATH.
+        _caminho_arquivo = """" & _executavel & """"
         'Chamando o compilador
         System.IO.File.WriteAllText(_caminho_programa, _texto)
         OutputTextBox.Text = ""
-        ' With the defaults this queues "g++ -c programa.cpp", then "g++ -o programa
-        ' programa.cpp". The relative name only resolves if the shell's current directory is
-        ' Application.StartupPath, where the file was just written.
+        ' With the defaults this queues '"<compiler>" -c programa.cpp', then '"<compiler>" -o
+        ' programa programa.cpp'. The relative name resolves because the shell's current directory
+        ' is Application.StartupPath, where the file was just written.
         MyProcess.StandardInput.WriteLine(_caminho_arquivo & " " & _compilador & " " & "programa.cpp")
         ' WriteLine returns before the compiler finishes. The shell runs the queued lines in
         ' order, and results arrive later through the output events.
@@ -122,7 +123,7 @@ Public Class formConsole
         _caminho_arquivo = Path.GetFileNameWithoutExtension(_executavel)
         ToolStripStatusLabel1.Text = Application.StartupPath + "\programa.exe"
         'Executando
-        Shell("cmd.exe /c programa.exe && pause", AppWinStyle.NormalFocus)
+        Shell("cmd.exe /c """ & Application.StartupPath & "\programa.exe"" && pause", AppWinStyle.NormalFocus)
 
     End Sub
 

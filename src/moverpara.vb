@@ -80,7 +80,7 @@ Public Class moverpara
             MsgBox("Selecione a categoria!")
             Exit Sub
         Else
-            idcategoria = lvCategorias.Items.Item(lvCategorias.FocusedItem.Index).SubItems.Item(0).Text
+            idcategoria = lvCategorias.SelectedItems(0).SubItems.Item(0).Text
         End If
 
         Try

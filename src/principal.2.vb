@@ -149,7 +149,7 @@ Partial Public Class principal
             tNode.Tag = dir
             tNode.ImageIndex = 7
             tNode.SelectedImageIndex = 17
-            loadFiles(tNode, dir)
+            loadFolders(tNode, dir)
         Catch exp As System.Exception
             MessageBox.Show(exp.Message.ToString, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -193,7 +193,7 @@ Partial Public Class principal
             ' Any exception in this handler, including one from indexing Nodes(0) on a node with
             ' no children, is swallowed and the selection simply stays as it is.
             If tvArquivos.SelectedNode.Nodes.Count = _
-          CStr(1) + tvArquivos.SelectedNode.Nodes(0).Text = "temp" Then
+          1 And tvArquivos.SelectedNode.Nodes(0).Text = "temp" Then
 
                 tvArquivos.SelectedNode.Nodes.Clear()
 
@@ -211,7 +211,7 @@ Partial Public Class principal
     End Sub
 
 
-    Private Sub tvArquivos_BeforeExpand(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewCancelEventArgs)
+    Private Sub tvArquivos_BeforeExpand(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewCancelEventArgs) Handles tvArquivos.BeforeExpand
 
         Try
             ' Only a node holding just the "temp" placeholder is filled, so a node that is already

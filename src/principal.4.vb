@@ -153,6 +153,7 @@ Partial Public Class principal
 
             Catch ex As Exception
                 MsgBox("Erro: " & ex.Source & "|" & ex.Message)
+                conect_banco.Close()
             End Try
         End If
 
@@ -356,9 +357,9 @@ Partial Public Class principal
     Private Sub tvCategorias_NodeMouseClick(sender As Object, e As System.Windows.Forms.TreeNodeMouseClickEventArgs) Handles tvCategorias.NodeMouseClick
         On Error Resume Next
 
-        ' Categories and snippets get different context menus, chosen by the selected node's
+        ' Categories and snippets get different context menus, chosen by the clicked node's
         ' depth.
-        If tvCategorias.SelectedNode.Level = 0 Then
+        If e.Node.Level = 0 Then
             Me.tvCategorias.ContextMenuStrip = MenuCategoria
         Else
             Me.tvCategorias.ContextMenuStrip = MenuCodigo
@@ -518,7 +519,7 @@ Partial Public Class principal
             moverpara.ShowDialog()
 
         Catch ex As Exception
-
+            conect_banco.Close()
         End Try
 
     End Sub
@@ -613,6 +614,7 @@ Partial Public Class principal
 
             Catch ex As Exception
                 MsgBox("Erro: " & ex.Source & "|" & ex.Message)
+                conect_banco.Close()
             End Try
         End If
 

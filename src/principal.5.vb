@@ -86,6 +86,7 @@ Partial Public Class principal
                 tvCategorias.Focus()
             Catch ex As Exception
                 MsgBox("Erro: " & ex.Source & "|" & ex.Message)
+                conect_banco.Close()
             End Try
         End If
     End Sub
@@ -236,6 +237,7 @@ Partial Public Class principal
                     tvCategorias.Focus()
                 Catch ex As Exception
                     MsgBox("Erro: Excluir Código|" & ex.Message)
+                    conect_banco.Close()
                 End Try
             End If
         Catch ex As Exception
@@ -245,7 +247,7 @@ Partial Public Class principal
     Private Sub MoverCodigoDetalhes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MoverCodigoDetalhes.Click
         Try
             ' This is the same lookup as the tree version, but it also fills txtLinguagem. Errors
-            ' end the click silently through the empty Catch.
+            ' end the click silently through the Catch, which closes the connection.
             Dim id_bus As Integer = lvDetalhes.Items(lvDetalhes.FocusedItem.Index).SubItems(6).Text
             Dim sql As String = "select * from codigos where id = " & id_bus
             Dim lista As OleDb.OleDbDataAdapter
@@ -267,7 +269,7 @@ Partial Public Class principal
             moverpara.lvCategorias.Focus()
             moverpara.ShowDialog()
         Catch ex As Exception
-
+            conect_banco.Close()
         End Try
     End Sub
 
@@ -355,7 +357,7 @@ Partial Public Class principal
         Dim pArquivo As String = Arquivo
         ' GetExtension includes the leading dot, for example ".vb" for "a.vb", which is the form
         ' the list entries use.
-        Dim strext As String = Path.GetExtension(pArquivo)
+        Dim strext As String = Path.GetExtension(pArquivo).ToLower
         Dim Verificacao As Boolean = False
         Dim listaArquivos As New List(Of String)
 

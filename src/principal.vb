@@ -91,7 +91,7 @@ Partial Public Class principal
     ''' Binds the ANSI entry point ShellExecuteA, so the verb, file, parameter and directory strings
     ''' are marshalled as ANSI text in the system code page.
     ''' </summary>
-    Public Declare Function ShellEx Lib "SHELL32.DLL" Alias "ShellExecuteA" (ByVal hwnd As Long, ByVal lpszOp As String, ByVal lpszFile As String, ByVal lpszParams As String, ByVal LpszDir As String, ByVal FsShowCmd As Long) As Long
+    Public Declare Function ShellEx Lib "SHELL32.DLL" Alias "ShellExecuteA" (ByVal hwnd As IntPtr, ByVal lpszOp As String, ByVal lpszFile As String, ByVal lpszParams As String, ByVal LpszDir As String, ByVal FsShowCmd As Integer) As IntPtr
 
     ''' <summary>
     ''' Auto lets the runtime pick SHGetFileInfoW on Unicode Windows, so SHFILEINFO has to be

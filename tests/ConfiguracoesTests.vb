@@ -83,7 +83,13 @@ Public Class ConfiguracoesTests
     <Fact>
     Public Sub J19_ConsoleCompilaMostraErrosEExecuta()
         NaJanela(Sub()
-                     Dim saida = Path.Combine(Pasta, "saida.txt")
+                     ' The compiler sits off PATH, and the program runs from another current folder.
+                     Dim compilador = Path.Combine(Path.GetTempPath(), "meu compilador", "compilar")
+                     Directory.CreateDirectory(Path.GetDirectoryName(compilador))
+                     File.WriteAllText(compilador, "#!/bin/sh" & vbLf & "exec g++ ""$@""" & vbLf)
+                     Diagnostics.Process.Start("chmod", "+x """ & compilador & """").WaitForExit()
+                     Dim atual = Environment.CurrentDirectory, outra = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "console-atual")).FullName
+                     Dim saida = Path.Combine(outra, "saida.txt")
                      File.Delete(saida)
                      File.Delete(Path.Combine(Pasta, "programa"))
                      Dim f = AbrirPrincipal(Exemplo())
@@ -96,7 +102,8 @@ Public Class ConfiguracoesTests
                                             c.ToolStripButton19.Enabled = True
                                             c.ToolStripButton19.PerformClick()
                                             recusa = Mensagens.Single()
-                                            SaveSetting(Application.ProductName, "Compilador", "Executavel", "/usr/bin/g++")
+                                            SaveSetting(Application.ProductName, "Compilador", "Executavel", compilador)
+                                            Environment.CurrentDirectory = outra
                                             c.fastCodigo.Text = "#include <fstream>" & vbLf & "int main() { std::ofstream(""saida.txt"") << ""ola""; }"
                                             AoAbrir(Of formConsole)(Sub(k)
                                                                         Disparar(k.fastCodigo, "OnKeyDown", New KeyEventArgs(Keys.F5))
@@ -127,7 +134,11 @@ Public Class ConfiguracoesTests
                                             c.Asterisco.Text = ""
                                             c.Close()
                                         End Sub)
-                     f.EditarCodigo.PerformClick()
+                     Try
+                         f.EditarCodigo.PerformClick()
+                     Finally
+                         Environment.CurrentDirectory = atual
+                     End Try
                      Assert.Equal("ola", File.ReadAllText(saida))
                      Assert.DoesNotContain("Erro:", console)
                      Assert.Contains("Erro: programa.cpp", erro)

@@ -102,15 +102,16 @@ Public Class DialogosTests
         NaJanela(Sub()
                      Dim figura = Path.Combine(Path.GetTempPath(), "figura-anexo.png")
                      Call New Bitmap(8, 8).Save(figura)
-                     Dim f = AbrirPrincipal(Exemplo())
+                     Dim f = AbrirPrincipal(Exemplo() & ";update codigos set codigofonte = '{\rtf1\ansi $db = new PDO()}' where id = 2")
                      f.txtTipoLinguagem.Text = "PHP"
                      f.tvCategorias.SelectedNode = f.tvCategorias.Nodes(0).Nodes(0)
-                     Dim anexos As String() = Nothing
+                     Dim anexos As String() = Nothing, aberto As String = Nothing
                      Dim previa As Size
                      Responder(DialogResult.Yes, DialogResult.Yes, DialogResult.Yes)
                      AoAbrir(Of codigo)(Sub(c)
                                             Esperar()
                                             Assert.Equal("Conexao", c.txtTitulo.Text)
+                                            aberto = c.fastCodigo.Text
                                             c.fastCodigo.Text = "$db = new PDO($dsn);"
                                             c.TabControl1.SelectedIndex = 2
                                             EscolherArquivo(figura)
@@ -131,6 +132,7 @@ Public Class DialogosTests
                                             c.Close()
                                         End Sub)
                      f.EditarCodigo.PerformClick()
+                     Assert.Equal("$db = new PDO()", aberto)
                      Assert.Single(anexos)
                      Assert.Matches("\\imagens\\Conexao\\[0-9a-f]{32}\.png$", anexos(0))
                      Assert.True(File.Exists(anexos(0).Replace("\", "/")))

@@ -166,7 +166,33 @@ Public Class FerramentasTests
                      EscolherArquivo(nota)
                      b.ToolStripButton10.PerformClick()
                      Assert.Equal("Nota escrita fora 1 2", b.rtbBloco.Text)
+
+                     ' Deleting another entry keeps the open note; a file that is not rich text leaves its path alone.
+                     Dim outra = Path.Combine(Path.GetTempPath(), "outra.bda"), ruim = Path.Combine(Path.GetTempPath(), "ruim.bda")
+                     File.WriteAllText(outra, "{\rtf1 outra}")
+                     File.WriteAllText(ruim, "{\rtf1 abc \'zz}")
+                     Executar("insert into blocodenotas (arquivo, autor) values ('" & outra & "', ''); insert into blocodenotas (arquivo, autor) values ('" & ruim & "', '')")
+                     b.ToolStripButton11.PerformClick()
+                     b.lvDetalhes.Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(1).Text = outra).Focused = True
+                     Responder(DialogResult.Yes, DialogResult.OK)
+                     b.ToolStripButton12.PerformClick()
+                     Esperar()
+                     Assert.Equal("Nota escrita fora 1 2", b.rtbBloco.Text)
+                     Responder(DialogResult.OK)
+                     EscolherArquivo(ruim)
+                     b.ToolStripButton10.PerformClick()
+                     Assert.Equal(nota, b.lblArquivo.Text)
+                     b.lvDetalhes.Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(1).Text = ruim).Focused = True
+                     Responder(DialogResult.OK)
+                     Disparar(b.lvDetalhes, "OnDoubleClick", EventArgs.Empty)
+                     Assert.Equal(nota, b.lblArquivo.Text)
+                     Assert.Equal("", b.lblID.Text)
                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Crypto_TextoAcentuadoVoltaInteiro()
+        Assert.Equal("Função ação", Crypto.Decrypt(Crypto.Encrypt("Função ação", "chave"), "chave"))
     End Sub
 
 End Class

@@ -120,10 +120,15 @@ Public Class PrincipalTests
                      If Directory.Exists(pasta) Then Directory.Delete(pasta, True)
                      Directory.CreateDirectory(pasta)
                      File.WriteAllText(Path.Combine(pasta, "leia.txt"), "texto do anexo")
+                     Directory.CreateDirectory(Path.Combine(pasta, "esquemas"))
+                     File.WriteAllText(Path.Combine(pasta, "esquemas", "tabelas.sql"), "create table t (id int)")
                      Call New Bitmap(4, 4).Save(Path.Combine(pasta, "figura.png"))
                      Dim f = AbrirPrincipal()
                      f.TabControl1.SelectedTab = f.TabPage2
                      Dim no = f.tvArquivos.Nodes(0).Nodes.Cast(Of TreeNode).Single(Function(n) n.Text = "Conexao")
+                     Dim subpasta = no.Nodes.Cast(Of TreeNode).Single(Function(n) n.Text = "esquemas")
+                     f.tvArquivos.SelectedNode = subpasta
+                     Assert.Equal("tabelas.sql", subpasta.Nodes.Cast(Of TreeNode).Single().Text)
                      Dim txt = no.Nodes.Cast(Of TreeNode).Single(Function(n) n.Text = "leia.txt")
                      f.tvArquivos.SelectedNode = txt
                      Disparar(f.tvArquivos, "OnKeyUp", New KeyEventArgs(Keys.Enter))
@@ -164,6 +169,12 @@ Public Class PrincipalTests
                      Assert.Empty(Mensagens)
                      Assert.False(f.IsDisposed)
                      Assert.True(f.NotifyIcon1.Visible)
+
+                     ' Sair (Application.Exit) still closes, after the question.
+                     Dim sair As New FormClosingEventArgs(CloseReason.ApplicationExitCall, False)
+                     Responder(DialogResult.Yes)
+                     Disparar(f, "OnFormClosing", sair)
+                     Assert.False(sair.Cancel)
                  End Sub)
     End Sub
 
