@@ -58,11 +58,14 @@ Public Class blocodeanotacao
             NomeArquivo = openDialog.FileName
             If IO.File.Exists(NomeArquivo) Then
                 Dim ArquivoSR As New IO.StreamReader(NomeArquivo)
+                Dim anterior As String = Me.rtbBloco.Rtf
                 Me.rtbBloco.Rtf = ArquivoSR.ReadToEnd()
-                If Err.Number <> 0 Then ArquivoSR.Close() : MsgBox("Erro: Abrir|" & Err.Description) : Exit Sub
+                ' Mono empties the box when the file is not rich text; Windows keeps the open note.
+                If Err.Number <> 0 Then Me.rtbBloco.Rtf = anterior
                 ' Mono's RTF reader keeps the closing paragraph mark as a line break; Windows' drops it.
                 If Me.rtbBloco.Text.EndsWith(vbLf) Then Me.rtbBloco.Select(Me.rtbBloco.TextLength - 1, 1) : Me.rtbBloco.SelectedText = ""
                 ArquivoSR.Close()
+                If Err.Number <> 0 Then MsgBox("Erro: Abrir|" & Err.Description) : Exit Sub
                 StatusLabel.Text = "[Editar]"
                 lblID.Text = ""
                 lblArquivo.Text = NomeArquivo
@@ -255,11 +258,14 @@ Public Class blocodeanotacao
 
         If IO.File.Exists(NomeArquivo) Then
             Dim ArquivoSR As New IO.StreamReader(NomeArquivo)
+            Dim anterior As String = Me.rtbBloco.Rtf
             Me.rtbBloco.Rtf = ArquivoSR.ReadToEnd()
-            If Err.Number <> 0 Then ArquivoSR.Close() : MsgBox("Erro: Abrir|" & Err.Description) : Exit Sub
+            ' Mono empties the box when the file is not rich text; Windows keeps the open note.
+            If Err.Number <> 0 Then Me.rtbBloco.Rtf = anterior
             ' Mono's RTF reader keeps the closing paragraph mark as a line break; Windows' drops it.
             If Me.rtbBloco.Text.EndsWith(vbLf) Then Me.rtbBloco.Select(Me.rtbBloco.TextLength - 1, 1) : Me.rtbBloco.SelectedText = ""
             ArquivoSR.Close()
+            If Err.Number <> 0 Then MsgBox("Erro: Abrir|" & Err.Description) : Exit Sub
             StatusLabel.Text = "[Editar]"
             ' A numeric lblID sends the next save to the update branch.
             lblID.Text = fileID

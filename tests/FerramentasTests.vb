@@ -182,6 +182,7 @@ Public Class FerramentasTests
                      EscolherArquivo(ruim)
                      b.ToolStripButton10.PerformClick()
                      Assert.Equal(nota, b.lblArquivo.Text)
+                     Assert.Equal("Nota escrita fora 1 2", b.rtbBloco.Text)
                      b.lvDetalhes.Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(1).Text = ruim).Focused = True
                      Responder(DialogResult.OK)
                      Disparar(b.lvDetalhes, "OnDoubleClick", EventArgs.Empty)
