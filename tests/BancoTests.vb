@@ -1,4 +1,4 @@
-''' <summary>J1's database part: criarbanco creates the database once.</summary>
+''' <summary>The start's database part: criarbanco creates the database once.</summary>
 <Collection("programa")>
 Public Class BancoTests
 

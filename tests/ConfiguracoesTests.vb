@@ -1,11 +1,11 @@
 Imports System.IO
 
-''' <summary>The settings dialog (J14) and the compiler console (J19), as the program opens them.</summary>
+''' <summary>The settings dialog and the compiler console, as the program opens them.</summary>
 <Collection("programa")>
 Public Class ConfiguracoesTests
 
     <Fact>
-    Public Sub J14_CadaEntradaDoOrbAbreSeuPainelEOkGuarda()
+    Public Sub CadaEntradaDoOrbAbreSeuPainelEOkGuarda()
         NaJanela(Sub()
                      Dim f = AbrirPrincipal(Exemplo())
                      Dim paineis As New List(Of String)
@@ -50,7 +50,7 @@ Public Class ConfiguracoesTests
     End Sub
 
     <Fact>
-    Public Sub J14_ExportaEImportaABaseDeConhecimento()
+    Public Sub ExportaEImportaABaseDeConhecimento()
         NaJanela(Sub()
                      Dim copia = Path.Combine(Path.GetTempPath(), "copia-base.mdb")
                      File.Delete(copia)
@@ -81,7 +81,7 @@ Public Class ConfiguracoesTests
     End Sub
 
     <Fact>
-    Public Sub J19_ConsoleCompilaMostraErrosEExecuta()
+    Public Sub ConsoleCompilaMostraErrosEExecuta()
         NaJanela(Sub()
                      ' The compiler sits off PATH, and the program runs from another current folder.
                      Dim compilador = Path.Combine(Path.GetTempPath(), "meu compilador", "compilar")

@@ -9,7 +9,7 @@ Public Class DialogosTests
     End Function
 
     <Fact>
-    Public Sub J03_NovaCategoriaERecusaNomeVazio()
+    Public Sub NovaCategoriaERecusaNomeVazio()
         NaJanela(Sub()
                      Dim f = AbrirPrincipal()
                      f.txtTipoLinguagem.Text = "PHP"
@@ -29,7 +29,7 @@ Public Class DialogosTests
     End Sub
 
     <Fact>
-    Public Sub J04_EditarCategoriaSoDaLinguagemEscolhida()
+    Public Sub EditarCategoriaSoDaLinguagemEscolhida()
         NaJanela(Sub()
                      Dim f = AbrirPrincipal(Exemplo() & ";insert into categorias (categoria, linguagem) values ('Vazia', 'JAVA')")
                      f.txtTipoLinguagem.Text = "PHP"
@@ -50,7 +50,7 @@ Public Class DialogosTests
     End Sub
 
     <Fact>
-    Public Sub J05_ExcluirCategoriaSoQuandoVaziaESoDaLinguagemEscolhida()
+    Public Sub ExcluirCategoriaSoQuandoVaziaESoDaLinguagemEscolhida()
         NaJanela(Sub()
                      Dim f = AbrirPrincipal(Exemplo() & ";insert into categorias (categoria, linguagem) values ('Vazia', 'JAVA');" &
                                             "insert into codigos (idcategoria,titulo,tipo,linguagem) values (4,'StringUtils','Classe','JAVA')")
@@ -71,7 +71,7 @@ Public Class DialogosTests
     End Sub
 
     <Fact>
-    Public Sub J06_NovoCodigoComCtrlSERecusaCamposVazios()
+    Public Sub NovoCodigoComCtrlSERecusaCamposVazios()
         NaJanela(Sub()
                      Dim f = AbrirPrincipal(Exemplo())
                      SaveSetting(Application.ProductName, "Opcoes", "Autor", "Bia")
@@ -98,7 +98,7 @@ Public Class DialogosTests
     End Sub
 
     <Fact>
-    Public Sub J08_EditarCodigoComAnexosGuardadosUmaVez()
+    Public Sub EditarCodigoComAnexosGuardadosUmaVez()
         NaJanela(Sub()
                      Dim figura = Path.Combine(Path.GetTempPath(), "figura-anexo.png")
                      Call New Bitmap(8, 8).Save(figura)
@@ -144,7 +144,7 @@ Public Class DialogosTests
     End Sub
 
     <Fact>
-    Public Sub J09_ExcluirCodigoDaArvoreEDaLista()
+    Public Sub ExcluirCodigoDaArvoreEDaLista()
         NaJanela(Sub()
                      Dim f = AbrirPrincipal(Exemplo())
                      f.txtTipoLinguagem.Text = "PHP"
@@ -164,7 +164,7 @@ Public Class DialogosTests
     End Sub
 
     <Fact>
-    Public Sub J10_MoverCodigoParaOutraCategoria()
+    Public Sub MoverCodigoParaOutraCategoria()
         NaJanela(Sub()
                      Dim f = AbrirPrincipal(Exemplo())
                      f.txtTipoLinguagem.Text = "PHP"
@@ -189,7 +189,7 @@ Public Class DialogosTests
     End Sub
 
     <Fact>
-    Public Sub J13_ImprimirEmHtmlComPrevia()
+    Public Sub ImprimirEmHtmlComPrevia()
         NaJanela(Sub()
                      Dim f = AbrirPrincipal(Exemplo())
                      f.txtTipoLinguagem.Text = "PHP"

@@ -1,6 +1,6 @@
 Imports System.IO
 
-''' <summary>The snippet editor's tools (J18) and the notepad (J16), as the main window opens them.</summary>
+''' <summary>The snippet editor's tools and the notepad, as the main window opens them.</summary>
 <Collection("programa")>
 Public Class FerramentasTests
 
@@ -10,7 +10,7 @@ Public Class FerramentasTests
     End Function
 
     <Fact>
-    Public Sub J18_EditorColoreAdvplLocalizaSubstituiEExportaHtml()
+    Public Sub EditorColoreAdvplLocalizaSubstituiEExportaHtml()
         NaJanela(Sub()
                      Dim html = Path.Combine(Path.GetTempPath(), "codigo-exportado.html")
                      File.Delete(html)
@@ -53,7 +53,7 @@ Public Class FerramentasTests
     End Sub
 
     <Fact>
-    Public Sub J18_FecharComAlteracaoPerguntaESalvaEImprime()
+    Public Sub FecharComAlteracaoPerguntaESalvaEImprime()
         NaJanela(Sub()
                      Dim f = AbrirPrincipal(Exemplo())
                      f.txtTipoLinguagem.Text = "PHP"
@@ -80,7 +80,7 @@ Public Class FerramentasTests
     End Sub
 
     <Fact>
-    Public Sub J16_BlocoDeAnotacoesSalvaListaAbreProcuraEExclui()
+    Public Sub BlocoDeAnotacoesSalvaListaAbreProcuraEExclui()
         NaJanela(Sub()
                      Dim nota = Path.Combine(Path.GetTempPath(), "reuniao.bda")
                      File.Delete(nota)
@@ -143,7 +143,7 @@ Public Class FerramentasTests
     End Sub
 
     <Fact>
-    Public Sub J16_NotaAbertaDoDiscoERegistradaUmaVez()
+    Public Sub NotaAbertaDoDiscoERegistradaUmaVez()
         NaJanela(Sub()
                      Dim nota = Path.Combine(Path.GetTempPath(), "do-disco.bda")
                      Using caixa As New RichTextBox() With {.Text = "Nota escrita fora"}

@@ -5,7 +5,7 @@ Imports System.IO
 Public Class PrincipalTests
 
     <Fact>
-    Public Sub J01_InicioCarregaLinguagensArvoreEArquivos()
+    Public Sub InicioCarregaLinguagensArvoreEArquivos()
         NaJanela(Sub()
                      Dim f = AbrirPrincipal()
                      Assert.Equal(18, f.txtTipoLinguagem.Items.Count)
@@ -18,7 +18,7 @@ Public Class PrincipalTests
     End Sub
 
     <Fact>
-    Public Sub J02_LinguagemMostraSuasCategoriasESeusCodigos()
+    Public Sub LinguagemMostraSuasCategoriasESeusCodigos()
         NaJanela(Sub()
                      Dim f = AbrirPrincipal(Exemplo())
                      f.txtTipoLinguagem.Text = "PHP"
@@ -34,7 +34,7 @@ Public Class PrincipalTests
     End Sub
 
     <Fact>
-    Public Sub J07_CategoriaListaCodigosECodigoMostraNotaAnexosECores()
+    Public Sub CategoriaListaCodigosECodigoMostraNotaAnexosECores()
         NaJanela(Sub()
                      Dim f = AbrirPrincipal(Exemplo() & ";update codigos set tipo = 'VB' where id = 3")
                      f.txtTipoLinguagem.Text = "PHP"
@@ -64,7 +64,7 @@ Public Class PrincipalTests
     End Sub
 
     <Fact>
-    Public Sub J11_PesquisaNaLinguagemOuEmTodas()
+    Public Sub PesquisaNaLinguagemOuEmTodas()
         NaJanela(Sub()
                      Dim f = AbrirPrincipal(Exemplo())
                      f.txtTipoLinguagem.Text = "PHP"
@@ -87,7 +87,7 @@ Public Class PrincipalTests
     End Sub
 
     <Fact>
-    Public Sub J12_ExpandeEFechaTodasAsCategorias()
+    Public Sub ExpandeEFechaTodasAsCategorias()
         NaJanela(Sub()
                      Dim f = AbrirPrincipal(Exemplo())
                      f.txtTipoLinguagem.Text = "PHP"
@@ -100,7 +100,7 @@ Public Class PrincipalTests
     End Sub
 
     <Fact>
-    Public Sub J15_SobreMostraTituloEVersao()
+    Public Sub SobreMostraTituloEVersao()
         NaJanela(Sub()
                      Dim f = AbrirPrincipal()
                      Dim produto As String = Nothing
@@ -114,7 +114,7 @@ Public Class PrincipalTests
     End Sub
 
     <Fact>
-    Public Sub J17_AbaArquivosAbreTextoEImagemEImprime()
+    Public Sub AbaArquivosAbreTextoEImagemEImprime()
         NaJanela(Sub()
                      Dim pasta = Path.Combine(Ajuda.Pasta, "imagens", "Conexao")
                      If Directory.Exists(pasta) Then Directory.Delete(pasta, True)
@@ -152,7 +152,7 @@ Public Class PrincipalTests
     End Sub
 
     <Fact>
-    Public Sub J20_FecharPerguntaOuMinimiza()
+    Public Sub FecharPerguntaOuMinimiza()
         NaJanela(Sub()
                      Dim f = AbrirPrincipal()
                      Responder(DialogResult.No)
@@ -179,7 +179,7 @@ Public Class PrincipalTests
     End Sub
 
     <Fact>
-    Public Sub J21_ArrastarCodigoParaOutraCategoria()
+    Public Sub ArrastarCodigoParaOutraCategoria()
         NaJanela(Sub()
                      Dim f = AbrirPrincipal(Exemplo())
                      f.txtTipoLinguagem.Text = "PHP"
