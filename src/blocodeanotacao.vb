@@ -85,21 +85,21 @@ Public Class blocodeanotacao
     ''' the list) updates that row's author on every save.
     ''' </summary>
     Private Sub ToolStripButton9_Click(sender As Object, e As EventArgs) Handles ToolStripButton9.Click
-        Dim openDialog As New SaveFileDialog()
+        Dim saveDialog As New SaveFileDialog()
         Dim conn As New OleDbConnection
         Dim ds As New DataSet
         Dim Sql As String
         ' The suggested file name is the first word of the text, split on spaces only.
         Dim arr() As String = Split(Split(Me.rtbBloco.Text)(0))
 
-        openDialog.DefaultExt = "*.bda"
-        openDialog.Filter = "Blocos de Anotações|*.bda"
-        openDialog.FileName = arr(0)
+        saveDialog.DefaultExt = "*.bda"
+        saveDialog.Filter = "Blocos de Anotações|*.bda"
+        saveDialog.FileName = arr(0)
         If rtbBloco.Text = "" Then
             rtbBloco.Focus()
         ElseIf StatusLabel.Text = "[Novo]" Then
-            If openDialog.ShowDialog() = Windows.Forms.DialogResult.OK And openDialog.FileName.Length > 0 Then
-                rtbBloco.SaveFile(openDialog.FileName, RichTextBoxStreamType.RichText)
+            If saveDialog.ShowDialog() = Windows.Forms.DialogResult.OK And saveDialog.FileName.Length > 0 Then
+                rtbBloco.SaveFile(saveDialog.FileName, RichTextBoxStreamType.RichText)
                 Try
                     conn.ConnectionString = strconn
                     conn.Open()
@@ -107,7 +107,7 @@ Public Class blocodeanotacao
                     Dim da As New OleDbDataAdapter(Sql, conn)
                     ' OleDb binds parameters by position, not by name, so the AddWithValue calls
                     ' must follow the order of the ? marks (arquivo, then autor).
-                    da.SelectCommand.Parameters.AddWithValue("@arquivo", openDialog.FileName)
+                    da.SelectCommand.Parameters.AddWithValue("@arquivo", saveDialog.FileName)
                     da.SelectCommand.Parameters.AddWithValue("@autor", NomeAutor)
                     ' The INSERT is sent as the adapter's SelectCommand; Fill runs it and reads no
                     ' rows.
@@ -117,7 +117,7 @@ Public Class blocodeanotacao
                     Call ListaArquivos()
                     StatusLabel.Text = "[Editar]"
                     lblID.Text = "gravado"
-                    lblArquivo.Text = openDialog.FileName
+                    lblArquivo.Text = saveDialog.FileName
                     Asterisco.Text = ""
                     MsgBox("O arquivo foi salvo!", MsgBoxStyle.Information, "Aviso")
                 Catch ex As Exception
@@ -321,14 +321,14 @@ Public Class blocodeanotacao
         End If
     End Sub
     Private Sub ApagarArquivo(ByVal Arquivo As String, ByVal ID As Integer)
-        Dim str As String = ""
+        Dim Sql As String = ""
         Dim conn As New OleDbConnection
         Dim ds As New DataSet
         Try
             conn.ConnectionString = strconn
             conn.Open()
-            str = "delete from blocodenotas where id = " & ID
-            Dim da As New OleDbDataAdapter(str, conn)
+            Sql = "delete from blocodenotas where id = " & ID
+            Dim da As New OleDbDataAdapter(Sql, conn)
             da.Fill(ds)
             ds.Reset()
             conn.Close()

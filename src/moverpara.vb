@@ -29,13 +29,13 @@ Public Class moverpara
             conexao.ConnectionString = strconn
             conexao.Open()
 
-            Dim del As String = "Select * from categorias where linguagem=? order by id"
-            Dim delcomando As New OleDbCommand(del, conexao)
+            Dim sql As String = "Select * from categorias where linguagem=? order by id"
+            Dim comando As New OleDbCommand(sql, conexao)
             ' OleDb binds ? placeholders by position, so this name is ignored.
-            delcomando.Parameters.AddWithValue("@linguagem", txtLinguagem.Text)
-            Dim deldsr As New OleDbDataAdapter(delcomando)
+            comando.Parameters.AddWithValue("@linguagem", txtLinguagem.Text)
+            Dim adaptador As New OleDbDataAdapter(comando)
             tabela = New DataSet()
-            deldsr.Fill(tabela)
+            adaptador.Fill(tabela)
             Dim i As Integer
             lvCategorias.Items.Clear()
 

@@ -79,8 +79,8 @@ Partial Public Class principal
         On Error Resume Next
 
         Dim extension As String = IO.Path.GetExtension(fname)
-        Dim flag As Boolean
-        flag = False
+        Dim encontrado As Boolean
+        encontrado = False
         ' Drops the leading dot, e.g. ".php" becomes "php". The match below is case-sensitive
         ' against lowercased keys, so callers pass lowercased names.
         extension = Mid(extension, 2, extension.Length - 1)
@@ -88,16 +88,16 @@ Partial Public Class principal
         For index As Integer = 0 To ImageList4.Images.Count - 1
             ' An image key such as "php.png" reduces to "php", so each ImageList4 key must be
             ' named after the extension it stands for.
-            Dim str As String = System.IO.Path.GetFileNameWithoutExtension(ImageList4.Images.Keys(index).ToLower)
-            If extension = str Then
+            Dim nomeImagem As String = System.IO.Path.GetFileNameWithoutExtension(ImageList4.Images.Keys(index).ToLower)
+            If extension = nomeImagem Then
                 fnode.ImageIndex = index
                 fnode.SelectedImageIndex = index
-                flag = True
+                encontrado = True
                 Exit For
             End If
         Next
 
-        If flag = False Then
+        If encontrado = False Then
             ' Default image for any extension with no matching key.
             fnode.ImageIndex = 18
             fnode.SelectedImageIndex = 18

@@ -530,22 +530,22 @@ Partial Public Class principal
 
         For DBResponse = 0 To oDS.Tables(0).Rows.Count - 1
 
-            Dim strRecID As Integer
+            Dim idCodigo As Integer
             Dim strResults As String
 
             Dim strCodigoFonte As String
             Dim strAnotacoes As String
-            Dim strIDCategoria As Integer
+            Dim idCategoria As Integer
             Dim strLinguagem As String
             Dim strTipoCodigo As String
             Dim strTitulo As String
 
-            strRecID = oDS.Tables(0).Rows(DBResponse)("id").ToString
+            idCodigo = oDS.Tables(0).Rows(DBResponse)("id").ToString
             strTitulo = oDS.Tables(0).Rows(DBResponse)("titulo").ToString
 
             strCodigoFonte = oDS.Tables(0).Rows(DBResponse)("codigofonte").ToString
             strAnotacoes = oDS.Tables(0).Rows(DBResponse)("anotacoes").ToString
-            strIDCategoria = oDS.Tables(0).Rows(DBResponse)("idcategoria").ToString
+            idCategoria = oDS.Tables(0).Rows(DBResponse)("idcategoria").ToString
             strLinguagem = oDS.Tables(0).Rows(DBResponse)("linguagem").ToString
             strTipoCodigo = oDS.Tables(0).Rows(DBResponse)("tipo").ToString
 
@@ -558,7 +558,7 @@ Partial Public Class principal
 
             strResults = strResults & "</style><body>"
 
-            vinculaDadosListView(strIDCategoria)
+            vinculaDadosListView(idCategoria)
 
             lblTitulo.Text = "Linguagem: " & strLinguagem & " - Fonte: " & strTitulo
 
@@ -603,7 +603,7 @@ Partial Public Class principal
             rtbCodigo.Font = New Font(NomeFonte, TamanhoFonte, FontStyle.Regular)
             rtbNote.Font = New Font(NomeFonteNote, TamanhoFonteNote, FontStyle.Regular)
 
-            sql = "Select * from arquivos where idcodigo = " & strRecID
+            sql = "Select * from arquivos where idcodigo = " & idCodigo
 
             cmd2 = New OleDbCommand(sql, oCon)
 

@@ -109,8 +109,8 @@ Partial Public Class principal
         End Try
     End Sub
     Private Sub EditarCodigo_Click(sender As System.Object, e As System.EventArgs)
-        Dim cID As String = tvCategorias.SelectedNode.ToString
-        cID = cID.Replace("TreeNode: ", "")
+        Dim titulo As String = tvCategorias.SelectedNode.ToString
+        titulo = titulo.Replace("TreeNode: ", "")
 
         codigo.lblAcao.Text = "Editar"
         codigo.txtCodigo.Text = tvCategorias.SelectedNode.Name
@@ -125,12 +125,12 @@ Partial Public Class principal
     End Sub
 
     Private Sub ExcluirCodigo_Click(sender As System.Object, e As System.EventArgs)
-        Dim cID As String = tvCategorias.SelectedNode.ToString
+        Dim titulo As String = tvCategorias.SelectedNode.ToString
         ' TreeNode.ToString returns "TreeNode: " followed by the node text. Stripping the prefix
         ' leaves the text, which is used only in the prompt.
-        cID = cID.Replace("TreeNode: ", "")
+        titulo = titulo.Replace("TreeNode: ", "")
 
-        If MsgBox("Deseja excluir o código <<" & cID & ">> ?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Excluir Código") = MsgBoxResult.Yes Then
+        If MsgBox("Deseja excluir o código <<" & titulo & ">> ?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Excluir Código") = MsgBoxResult.Yes Then
             Try
                 conect_banco.ConnectionString = strconn
                 conect_banco.Open()
@@ -565,21 +565,21 @@ Partial Public Class principal
     End Sub
 
     Private Sub RibbonButton7_Click(sender As System.Object, e As System.EventArgs) Handles EditarCategoria.Click
-        Dim cID As String = tvCategorias.SelectedNode.ToString
-        cID = cID.Replace("TreeNode: ", "")
+        Dim titulo As String = tvCategorias.SelectedNode.ToString
+        titulo = titulo.Replace("TreeNode: ", "")
 
         categoria.lblAcao.Text = "Editar"
-        categoria.txtCategoria.Text = cID
+        categoria.txtCategoria.Text = titulo
         categoria.txtCodigo.Text = tvCategorias.SelectedNode.Name
         categoria.ShowDialog()
     End Sub
 
     Private Sub RibbonButton8_Click(sender As System.Object, e As System.EventArgs) Handles ExcluirCategoria.Click
 
-        Dim cID As String = tvCategorias.SelectedNode.ToString
-        cID = cID.Replace("TreeNode: ", "")
+        Dim titulo As String = tvCategorias.SelectedNode.ToString
+        titulo = titulo.Replace("TreeNode: ", "")
 
-        If MsgBox("Deseja excluir a categoria " & cID & "?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Excluir Categoria") = MsgBoxResult.Yes Then
+        If MsgBox("Deseja excluir a categoria " & titulo & "?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Excluir Categoria") = MsgBoxResult.Yes Then
             Try
                 conect_banco.ConnectionString = strconn
                 conect_banco.Open()
@@ -594,7 +594,7 @@ Partial Public Class principal
                 ' Any row at all means the category still holds snippets. Deletion is refused and
                 ' the connection is closed before leaving.
                 For Each rows In dt.Rows
-                    MsgBox("A categoria " & cID.ToUpper & " contém registros cadastrados." & vbCrLf & "Antes de excluir uma categoria, exclua primeiro os registros.", MsgBoxStyle.Critical, "Aviso")
+                    MsgBox("A categoria " & titulo.ToUpper & " contém registros cadastrados." & vbCrLf & "Antes de excluir uma categoria, exclua primeiro os registros.", MsgBoxStyle.Critical, "Aviso")
                     conect_banco.Close()
                     Exit Sub
                 Next
@@ -610,7 +610,7 @@ Partial Public Class principal
                 AtualizarToolStripMenuItem.PerformClick()
 
                 tvCategorias.Focus()
-                NovoCodigoToolStripMenuItem1.Text = "Adicionar [" & cID & "]"
+                NovoCodigoToolStripMenuItem1.Text = "Adicionar [" & titulo & "]"
 
             Catch ex As Exception
                 MsgBox("Erro: " & ex.Source & "|" & ex.Message)
