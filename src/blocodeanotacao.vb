@@ -231,10 +231,10 @@ Public Class blocodeanotacao
                 Dim lvItem As New ListViewItem()
                 lvItem.Text = sCodigo
                 lvDetalhes.Items.Add(lvItem)
-                lvItem.SubItems.Add(sArquivo.ToString())
-                lvItem.SubItems.Add(sAutor.ToString())
-                lvItem.SubItems.Add(sTamanho.ToString())
-                lvItem.SubItems.Add(sData.ToString())
+                lvItem.SubItems.Add(sArquivo)
+                lvItem.SubItems.Add(sAutor)
+                lvItem.SubItems.Add(sTamanho)
+                lvItem.SubItems.Add(sData)
             Next r
             connex.Close()
         Catch ex As Exception

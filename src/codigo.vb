@@ -488,9 +488,9 @@ Public Class codigo
             FastNote.ForeColor = Color.Black
 
             If Mid$(row.Item("codigofonte"), 1, 6) = "{\rtf1" Then
-                fastCodigo.Text = funcoes.ConvertRtfToText((row.Item("codigofonte")))
+                fastCodigo.Text = funcoes.ConvertRtfToText(row.Item("codigofonte"))
             Else
-                fastCodigo.Text = (row.Item("codigofonte"))
+                fastCodigo.Text = row.Item("codigofonte")
             End If
 
             ' Done after the text is loaded so that loading is neither an undo step nor a change.

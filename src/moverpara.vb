@@ -54,7 +54,7 @@ Public Class moverpara
                 ' it back.
                 itens.Text = idCat
                 lvCategorias.Items.Add(itens)
-                itens.SubItems.Add(nomeCategoria.ToString)
+                itens.SubItems.Add(nomeCategoria)
 
 
             Next i

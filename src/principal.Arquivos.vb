@@ -131,7 +131,7 @@ Partial Public Class principal
             ' First-level folders are filled with their files right away. Deeper levels are loaded
             ' on demand through the "temp" placeholder.
             For Each dir In My.Computer.FileSystem.GetDirectories(rootstr)
-                addSubFolder(CStr(dir))
+                addSubFolder(dir)
             Next
             loadFiles(rootNode, rootstr)
         Catch ex As Exception
@@ -151,7 +151,7 @@ Partial Public Class principal
             tNode.SelectedImageIndex = 17
             loadFolders(tNode, dir)
         Catch exp As System.Exception
-            MessageBox.Show(exp.Message.ToString, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show(exp.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -162,7 +162,7 @@ Partial Public Class principal
         Dim childNode As TreeNode
         For Each dir In Directory.GetDirectories(fPath)
             folder = CStr(getFolder(dir))
-            childNode = parentNode.Nodes.Add(CStr(folder))
+            childNode = parentNode.Nodes.Add(folder)
             childNode.Tag = dir
             ' The placeholder child makes the folder show an expand sign without reading its
             ' contents yet. BeforeExpand replaces it with the real entries.
@@ -178,12 +178,12 @@ Partial Public Class principal
         Dim childNode As TreeNode
 
         For Each file In Directory.GetFiles(dir)
-            childNode = fnode.Nodes.Add(CStr(file))
+            childNode = fnode.Nodes.Add(file)
             ' Tag and Text are lowercased so that the extension match in getIcons works on names
             ' like "README.TXT".
-            childNode.Tag = CStr(file.ToLower)
+            childNode.Tag = file.ToLower
             childNode.Text = System.IO.Path.GetFileName(file.ToLower)
-            getIcons(childNode, CStr(file.ToLower))
+            getIcons(childNode, file.ToLower)
         Next
     End Sub
 
@@ -217,7 +217,7 @@ Partial Public Class principal
             ' Only a node holding just the "temp" placeholder is filled, so a node that is already
             ' loaded is not read from disk again when expanded.
             If e.Node.Nodes.Count = 1 Then
-                If e.Node.Nodes(0).Text.ToString = "temp" Then
+                If e.Node.Nodes(0).Text = "temp" Then
                     e.Node.Nodes.Clear()
                     loadFolders(e.Node, e.Node.Tag.ToString)
                 End If

@@ -77,15 +77,15 @@ Partial Public Class principal
                 Dim lstItem As New ListViewItem("item1", fotoCat)
                 lstItem.Text = titulo
                 Me.lvDetalhes.Items.Add(lstItem)
-                lstItem.SubItems.Add(tipo.ToString)
-                lstItem.SubItems.Add(autor.ToString)
-                lstItem.SubItems.Add(criado.ToString)
-                lstItem.SubItems.Add(alterado.ToString)
-                lstItem.SubItems.Add(linguagem.ToString)
+                lstItem.SubItems.Add(tipo)
+                lstItem.SubItems.Add(autor)
+                lstItem.SubItems.Add(criado)
+                lstItem.SubItems.Add(alterado)
+                lstItem.SubItems.Add(linguagem)
                 ' Subitem order fixes the column indexes. Index 0 is the title, then tipo 1, autor
                 ' 2, criado 3, alterado 4, linguagem 5 and id 6. The double-click handler reads
                 ' the id from index 6.
-                lstItem.SubItems.Add(cod.ToString)
+                lstItem.SubItems.Add(cod)
             Next
 
             sql = "Select * from categorias where id = " & cID
@@ -315,12 +315,12 @@ Partial Public Class principal
             Dim lstItem As New ListViewItem("item1", fotoCat)
             lstItem.Text = titulo
             Me.lvDetalhes.Items.Add(lstItem)
-            lstItem.SubItems.Add(tipo.ToString)
-            lstItem.SubItems.Add(autor.ToString)
-            lstItem.SubItems.Add(criado.ToString)
-            lstItem.SubItems.Add(alterado.ToString)
-            lstItem.SubItems.Add(linguagem.ToString)
-            lstItem.SubItems.Add(cod.ToString)
+            lstItem.SubItems.Add(tipo)
+            lstItem.SubItems.Add(autor)
+            lstItem.SubItems.Add(criado)
+            lstItem.SubItems.Add(alterado)
+            lstItem.SubItems.Add(linguagem)
+            lstItem.SubItems.Add(cod)
         Next
 
         nCone.Close()
