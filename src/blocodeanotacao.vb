@@ -160,7 +160,6 @@ Public Class blocodeanotacao
                 conn.Close()
                 Call ListaArquivos()
                 StatusLabel.Text = "[Editar]"
-                lblArquivo.Text = lblArquivo.Text
                 Asterisco.Text = ""
                 ' This overwrites the id read in the loop above, so later saves of this file take
                 ' the "gravado" branch and skip the database.
@@ -185,7 +184,6 @@ Public Class blocodeanotacao
                 conn.Close()
                 Call ListaArquivos()
                 StatusLabel.Text = "[Editar]"
-                lblArquivo.Text = lblArquivo.Text
                 Asterisco.Text = ""
                 MsgBox("O arquivo foi salvo!", MsgBoxStyle.Information, "Aviso")
             Catch ex As Exception
@@ -246,18 +244,14 @@ Public Class blocodeanotacao
         On Error Resume Next
         Dim fileName As String
         Dim fileID As Integer
-        Dim openDialog As New OpenFileDialog()
-        Dim NomeArquivo As String
 
         ' With no focused item, both reads fail and are skipped. File.Exists then gets Nothing and
         ' returns False, so the not-found message appears.
         fileID = lvDetalhes.Items.Item(lvDetalhes.FocusedItem.Index).SubItems.Item(0).Text
         fileName = lvDetalhes.Items.Item(lvDetalhes.FocusedItem.Index).SubItems.Item(1).Text
 
-        NomeArquivo = fileName
-
-        If IO.File.Exists(NomeArquivo) Then
-            Dim ArquivoSR As New IO.StreamReader(NomeArquivo)
+        If IO.File.Exists(fileName) Then
+            Dim ArquivoSR As New IO.StreamReader(fileName)
             Dim anterior As String = Me.rtbBloco.Rtf
             Me.rtbBloco.Rtf = ArquivoSR.ReadToEnd()
             ' Mono empties the box when the file is not rich text; Windows keeps the open note.

@@ -151,8 +151,6 @@ Public Class codigo
 
         Dim tabela As DataTable
 
-        Dim colunas(0) As DataColumn
-
         Dim pk(0) As DataColumn
 
 
@@ -194,8 +192,6 @@ Public Class codigo
 
         Dim tabela As DataTable
 
-        Dim colunas(0) As DataColumn
-
         Dim pk(0) As DataColumn
 
 
@@ -236,9 +232,6 @@ Public Class codigo
 
     Private Sub cmdSalvar_Click(sender As System.Object, e As System.EventArgs) Handles cmdSalvar.Click
         Dim HoraAgora As Date = Date.Now
-        Dim Ano As Integer = Format(HoraAgora, "yyyy")
-        Dim Mes As Integer = Format(HoraAgora, "MM")
-        Dim Dia As Integer = Format(HoraAgora, "dd")
         ' Only the short date is kept, so the time of day is dropped. The value is stored as text
         ' in the current regional format, which makes criado and alterado depend on the machine's
         ' culture.
@@ -526,7 +519,6 @@ Public Class codigo
 
     Private Sub btnAdicionar_Click(sender As System.Object, e As System.EventArgs) Handles btnAdicionar.Click
 
-        Dim VarA As String = ""
         Dim ext As String = ""
         Dim nomeGerado As String = ""
         ' The title becomes a folder name, so characters not allowed in paths make CreateDirectory
@@ -538,8 +530,7 @@ Public Class codigo
             Dim resposta As DialogResult = oDlg.ShowDialog
 
             If resposta = DialogResult.OK Then
-                For Each VarA In oDlg.FileNames
-                    Dim file As String = VarA.ToString
+                For Each file As String In oDlg.FileNames
 
                     If Not System.IO.Directory.Exists(DiretorioNovo) Then
                         System.IO.Directory.CreateDirectory(DiretorioNovo)
@@ -601,8 +592,6 @@ Public Class codigo
     ''' </summary>
     Private Sub btnRemover_Click(sender As System.Object, e As System.EventArgs) Handles btnRemover.Click
 
-        Dim ExisteArquivo As Integer = 0
-
         Dim Comando As OleDb.OleDbDataAdapter
 
         Dim sql As String
@@ -611,7 +600,6 @@ Public Class codigo
             Dim resposta As MsgBoxResult
             resposta = MsgBox("Deseja excluir o arquivo?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Excluir Arquivo")
             If resposta = vbYes Then
-                sql = ""
                 conect_banco.Open()
 
                 sql = "SELECT arquivo FROM arquivos WHERE arquivo = ? and idcodigo = ?"
@@ -628,7 +616,6 @@ Public Class codigo
 
                 Dim row1
 
-                ExisteArquivo = 0
                 For Each row1 In dt.Rows()
                     sql = "DELETE FROM arquivos WHERE arquivo = ? and idcodigo = ?"
                     Dim Comando2 As OleDb.OleDbDataAdapter
@@ -663,8 +650,6 @@ Public Class codigo
     ''' message box.
     ''' </summary>
     Public Sub ListarArquivos()
-
-        Dim existe As Boolean = False
 
         lvArquivos.Items.Clear()
 
@@ -701,8 +686,6 @@ Public Class codigo
 
                 lstItem.SubItems.Add(TamanhoArquivo(linha))
                 lstItem.SubItems.Add(DataArquivo(linha))
-
-                existe = True
             Next
 
             conect_banco.Close()

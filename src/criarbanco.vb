@@ -260,8 +260,6 @@ Module criarbanco
     ''' </summary>
     Public Sub criarInseirLinguagens()
 
-        Dim sucesso As Boolean = False
-
         Dim connection As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" + Application.StartupPath + "\basedeconhecimento.mdb;User Id=admin;Password=;")
 
         Dim commandL1 As New OleDb.OleDbCommand()
@@ -400,8 +398,6 @@ Module criarbanco
     ''' </summary>
     Public Function criarTabelaTipos()
 
-        Dim sucesso As Boolean = False
-
         Dim connection As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" + Application.StartupPath + "\basedeconhecimento.mdb;User Id=admin;Password=;")
 
         Dim command2 As New OleDb.OleDbCommand("CREATE TABLE tipos ( id int identity ,tipo NVarchar(255),CONSTRAINT [pk_id] PRIMARY KEY (id)) ", connection)
@@ -444,8 +440,6 @@ Module criarbanco
     ''' and the first failure stops the rest.
     ''' </summary>
     Public Sub criarInseirTipos()
-        Dim sucesso As Boolean = False
-
         Dim connection As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" + Application.StartupPath + "\basedeconhecimento.mdb;User Id=admin;Password=;")
 
         Dim commandTipos1 As New OleDb.OleDbCommand()

@@ -57,7 +57,6 @@ Public Class formConsole
     End Sub
 
     Private Sub ExecuteButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExecuteButton.Click
-        Dim novoProcesso As New Process
         Dim _caminho_programa As String
         Dim _caminho_arquivo As String
         Dim _compilador As String
@@ -108,19 +107,6 @@ Public Class formConsole
 
 
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
-        Dim MyProcess As New Process
-        Dim _caminho_programa As String
-        Dim _caminho_arquivo As String
-        Dim _compilador As String
-        Dim _executavel As String
-        Dim _saida As String
-        Dim _texto As String
-        _texto = fastCodigo.Text
-        _caminho_programa = Application.StartupPath & "\programa.cpp"
-        _executavel = GetSetting(Application.ProductName, "Compilador", "Executavel", "")
-        _compilador = GetSetting(Application.ProductName, "Compilador", "Compilador", "-c")
-        _saida = GetSetting(Application.ProductName, "Compilador", "Objeto", "-o")
-        _caminho_arquivo = Path.GetFileNameWithoutExtension(_executavel)
         ToolStripStatusLabel1.Text = Application.StartupPath + "\programa.exe"
         'Executando
         Shell("cmd.exe /c """ & Application.StartupPath & "\programa.exe"" && pause", AppWinStyle.NormalFocus)
@@ -174,8 +160,7 @@ Public Class formConsole
             'Leitura das linhas
             Try
                 Using objReader As New System.IO.StreamReader(oDlg.FileName)
-                    Dim slinha As String = objReader.ReadToEnd
-                    fastCodigo.Text = slinha
+                    fastCodigo.Text = objReader.ReadToEnd
                     ToolStripStatusLabel1.Text = oDlg.FileName
 
                 End Using
@@ -188,13 +173,11 @@ Public Class formConsole
 
     Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
         Dim SaveFile As New SaveFileDialog
-        Dim strNewText As String = ""
         SaveFile.Filter = "C++|*.cpp"
         ' This is the last opened or saved path, or blank if there is none yet.
         SaveFile.FileName = ToolStripStatusLabel1.Text
         If SaveFile.ShowDialog = Windows.Forms.DialogResult.OK Then
-            strNewText = fastCodigo.Text
-            System.IO.File.WriteAllText(SaveFile.FileName, strNewText)
+            System.IO.File.WriteAllText(SaveFile.FileName, fastCodigo.Text)
             ToolStripStatusLabel1.Text = SaveFile.FileName
         End If
     End Sub

@@ -118,7 +118,6 @@ Partial Public Class principal
 
     Public Sub ListaLinguagens()
 
-        Dim Colunas(0) As DataColumn
         Dim Colunas3(0) As DataColumn
         Dim dt3 As New DataTable
 
@@ -158,10 +157,8 @@ Partial Public Class principal
 
         Dim i, k As Integer
 
-        Dim Colunas(0) As DataColumn
         Dim Colunas2(0) As DataColumn
 
-        Dim dt3 As New DataTable
         Dim dt As New DataTable
         Dim dts As New DataTable
 
@@ -461,10 +458,8 @@ Partial Public Class principal
 
     Private Sub NovoCodigo_Click(sender As Object, e As EventArgs)
 
-        Dim titulo As String
         Dim Indice As Integer
 
-        titulo = tvCategorias.SelectedNode.ToString
         Indice = tvCategorias.SelectedNode.Name
 
         codigo.lblAcao.Text = "Novo"
@@ -495,19 +490,14 @@ Partial Public Class principal
 
         Dim oCon As New OleDb.OleDbConnection
         Dim oDS, oDS2 As New DataSet
-        Dim ind As Integer = 0
         Dim DBResponse As Integer = 0
         Dim caminhoeextensao, extensao As String
         Dim cmd As OleDbCommand
         Dim cmd2 As OleDbCommand
         Dim da, da2 As OleDb.OleDbDataAdapter
 
-        Dim BuscaWeb, BuscaTexto As Boolean
-
         caminhoeextensao = ""
         extensao = ""
-        BuscaWeb = GetSetting(Application.ProductName, "Impressao", "web", True)
-        BuscaTexto = GetSetting(Application.ProductName, "Impressao", "texto", False)
 
         oCon.ConnectionString = strconn
 

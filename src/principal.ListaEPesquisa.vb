@@ -11,7 +11,6 @@ Partial Public Class principal
         Dim comm As OleDbCommand
         Dim sql As String
 
-        Dim cTipo As String = ""
         Dim nCone As OleDbConnection
         Dim ds As DataSet
         Dim fotoCat As Integer = 0
@@ -47,11 +46,9 @@ Partial Public Class principal
                 Dim cod As String = ds.Tables(0).Rows(c).Item("id").ToString
                 Dim linguagem As String = ds.Tables(0).Rows(c).Item("linguagem").ToString
 
-                cTipo = tipo
-
                 ' Chooses the image index from the upper-cased type. Accented names must match
                 ' after ToUpper, so "método" gives 20. Any other type gets image 2.
-                Select Case cTipo.ToUpper
+                Select Case tipo.ToUpper
                     Case "SQL"
                         fotoCat = 14
                     Case "MACRO"
@@ -109,9 +106,6 @@ Partial Public Class principal
         End Try
     End Sub
     Private Sub EditarCodigo_Click(sender As System.Object, e As System.EventArgs)
-        Dim titulo As String = tvCategorias.SelectedNode.ToString
-        titulo = titulo.Replace("TreeNode: ", "")
-
         codigo.lblAcao.Text = "Editar"
         codigo.txtCodigo.Text = tvCategorias.SelectedNode.Name
         codigo.btnAdicionar.Enabled = True
@@ -204,7 +198,6 @@ Partial Public Class principal
     Private Sub tvCategorias_DoubleClick(sender As Object, e As System.EventArgs) Handles tvCategorias.DoubleClick
         ' Errors are ignored, so a double-click with no node selected does nothing visible.
         On Error Resume Next
-        Dim cTexto As String = tvCategorias.SelectedNode.ToString
         Dim cCod As Integer = tvCategorias.SelectedNode.Name
 
         ' Level 0 nodes are categories, so a double-click starts a new snippet in that category
@@ -236,7 +229,6 @@ Partial Public Class principal
         Dim comm As OleDbCommand
         Dim sql As String
 
-        Dim cTipo As String = ""
         Dim nCone As OleDbConnection
         Dim ds As DataSet
         Dim fotoCat As Integer = 0
@@ -287,9 +279,7 @@ Partial Public Class principal
             Dim cod As String = ds.Tables(0).Rows(c).Item("id").ToString
             Dim linguagem As String = ds.Tables(0).Rows(c).Item("linguagem").ToString
 
-            cTipo = tipo
-
-            Select Case cTipo.ToUpper
+            Select Case tipo.ToUpper
                 Case "SQL"
                     fotoCat = 14
                 Case "MACRO"

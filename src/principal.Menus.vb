@@ -24,7 +24,6 @@ Partial Public Class principal
         If IsNothing(tvCategorias.SelectedNode) Then
             Exit Sub
         End If
-        Dim textoSelecionado As String = tvCategorias.SelectedNode.ToString
         ' The node's Name carries the category id as text. It is converted implicitly, so a
         ' non-numeric Name throws here.
         Dim idSelecionado As Integer = tvCategorias.SelectedNode.Name
@@ -44,11 +43,6 @@ Partial Public Class principal
     End Sub
 
     Private Sub RibbonButton10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditarCodigo.Click
-        Dim textoSelecicionado As String = tvCategorias.SelectedNode.ToString
-        ' TreeNode.ToString returns "TreeNode: " plus the node text. Stripping the prefix leaves
-        ' only the caption for the message.
-        textoSelecicionado = textoSelecicionado.Replace("TreeNode: ", "")
-
         codigo.lblAcao.Text = "Editar"
         codigo.txtCodigo.Text = tvCategorias.SelectedNode.Name
         codigo.btnAdicionar.Enabled = True
@@ -354,10 +348,9 @@ Partial Public Class principal
     End Sub
 
     Private Sub AbrirArquivo(ByVal Arquivo As String)
-        Dim pArquivo As String = Arquivo
         ' GetExtension includes the leading dot, for example ".vb" for "a.vb", which is the form
         ' the list entries use.
-        Dim strext As String = Path.GetExtension(pArquivo).ToLower
+        Dim strext As String = Path.GetExtension(Arquivo).ToLower
         Dim Verificacao As Boolean = False
         Dim listaArquivos As New List(Of String)
 
@@ -380,11 +373,9 @@ Partial Public Class principal
         listaArquivos.Add(".php")
 
         For Each item As String In listaArquivos
-            Dim i As Integer = 0
-
             If strext = item.ToLower Then
                 Verificacao = True
-                FastTexto.OpenFile(pArquivo.ToLower)
+                FastTexto.OpenFile(Arquivo.ToLower)
                 wbOutros.Visible = False
                 FastTexto.Visible = True
                 FastTexto.Dock = DockStyle.Fill
@@ -395,7 +386,7 @@ Partial Public Class principal
         ' Any extension not in the list goes to the WebBrowser, which opens the path as a page or
         ' hands it to its registered viewer.
         If Verificacao = False Then
-            wbOutros.Navigate(pArquivo.ToLower)
+            wbOutros.Navigate(Arquivo.ToLower)
             FastTexto.Visible = False
             wbOutros.Visible = True
             wbOutros.Dock = DockStyle.Fill
