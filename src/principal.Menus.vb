@@ -9,14 +9,14 @@ Partial Public Class principal
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Field order and sizes must match the Win32 SHFILEINFO layout. 260 is MAX_PATH and 80 is the
-    ''' fixed type-name length, so changing either shifts every field after it.
+    ''' Field order and sizes must match the Win32 SHFILEINFO layout. The display name holds MAX_PATH
+    ''' characters and 80 is the fixed type-name length, so changing either shifts every field after it.
     ''' </summary>
     Private Structure SHFILEINFO
         Public hIcon As IntPtr ' : icon
         Public iIcon As Integer ' : icoIndex
         Public dwAttributes As Integer ' : SFGAO_ flags
-        <MarshalAs(UnmanagedType.ByValTStr, SizeConst:=260)> Public szDisplayName As String
+        <MarshalAs(UnmanagedType.ByValTStr, SizeConst:=MAX_PATH)> Public szDisplayName As String
         <MarshalAs(UnmanagedType.ByValTStr, SizeConst:=80)> Public szTypeName As String
     End Structure
 
